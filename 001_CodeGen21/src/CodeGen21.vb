@@ -60,8 +60,8 @@ Module CodeGen21
 
         pEncryptedStringA = AsciiCodeGen(pStringA)
 
-        'StringB is EVTEZANORTOVON
-        pStringB = AsciiCodeGen("EVTEZANORTOVON")
+        'StringB is EVTEZANORTOVON21, 16 characters like StringA
+        pStringB = AsciiCodeGen("EVTEZANORTOVON21")
 
         ' Both inputs are 32 hex digits; XOR is taken digit by digit, and each result is 0 to F,
         ' so the output stays 32 digits.

@@ -28,6 +28,27 @@ Public Class C_NBMap
         NBP_LOW
     End Enum
 
+    Public Enum E_GlobalInfo
+        ND_COUNT = 1
+        ND_PERFORMANCE_HISTOGRAM
+        ND_TRANSFER_HISTOGRAM
+        ND_TRANSFEROR_ERROR
+        ND_COM_STATE
+        ND_IN_QUEUE
+        ND_SENT_QUEUE
+        ND_OUT_QUEUE
+        ND_CLIENTS_NMBR
+        ND_COM_PORT
+    End Enum
+
+    Public Enum E_NBOBJ_ADDR
+        BOARD_NUMBER = 1
+        SERIAL_NUMBER
+        VERSION_NUMBER
+        SW_VERSION_NUMBER
+        LAST_CAL_DATE
+    End Enum
+
     Public Enum E_ObjSize
         ND_BYTE = 1
         ND_WORD = 2
