@@ -84,6 +84,42 @@ Public Class Bus
         Return bOk
     End Function
 
+    ' an EEPROM byte through the drive's handshake (&H82 write)
+    Public Shared Sub WriteEeprom(ByVal m As C_NBMap, ByVal iAddr As Integer, ByVal iValue As Integer)
+        Poke(m, &HFD88, iAddr)
+        Poke(m, &HFD89, iValue)
+        Poke(m, &HFD8A, &H82)
+    End Sub
+
+    ' runs job while answer is called for each modal form that opens (dialogs, message boxes)
+    Public Shared Sub Answering(ByVal answer As Action(Of Form), ByVal job As Action)
+        Dim t As New System.Windows.Forms.Timer
+        t.Interval = 100
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms
+                                   If f.Modal Then
+                                       answer(f)
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            job()
+        Finally
+            t.Stop()
+        End Try
+    End Sub
+
+    ' lets the program's timers run for the given time
+    Public Shared Sub Pump(ByVal iMs As Integer)
+        Dim t As Date = Now.AddMilliseconds(iMs)
+        Do While Now < t
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not Server.HasExited Then Server.Kill()
     End Sub

@@ -10,22 +10,15 @@ Public Class KeyTests
 
     ' answers the password dialog with sPswd and closes the message that follows
     Private Shared Function EnterPassword(ByVal dic As C_Dictionary, ByVal sPswd As String) As Boolean
-        Dim t As New Timer
-        t.Interval = 100
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
-                                   If TypeOf f Is DialogPassword Then
-                                       CType(f, DialogPassword).TB_Pswd.Text = sPswd
-                                       CType(f, DialogPassword).BN_OK.PerformClick()
-                                   ElseIf f.Modal Then
-                                       f.Close()
-                                   End If
-                                   Exit For
-                               Next
-                           End Sub
-        t.Start()
-        Dim bResult As Boolean = dic.ChangeCurrentPassWord(True)
-        t.Stop()
+        Dim bResult As Boolean
+        Bus.Answering(Sub(f)
+                          If TypeOf f Is DialogPassword Then
+                              CType(f, DialogPassword).TB_Pswd.Text = sPswd
+                              CType(f, DialogPassword).BN_OK.PerformClick()
+                          Else
+                              f.Close()
+                          End If
+                      End Sub, Sub() bResult = dic.ChangeCurrentPassWord(True))
         Return bResult
     End Function
 
