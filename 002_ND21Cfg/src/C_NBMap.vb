@@ -1523,6 +1523,10 @@ Public Class C_NBMap
 
             Select Case m_eObjSize
 
+                Case 0 ' slot not set up: nothing to read
+
+                    Return False
+
                 Case E_ObjSize.ND_BYTE, E_ObjSize.ND_WORD, E_ObjSize.ND_LONG, E_ObjSize.ND_FLAG
 
                     If ((m_iAddresse >= &H100 And m_iAddresse <= &H1FF) Or _
