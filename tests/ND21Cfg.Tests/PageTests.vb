@@ -210,6 +210,32 @@ Public Class PageTests
         Assert.Equal(12, Bus.Peek(m, &HFF70))
     End Sub
 
+    <Fact>
+    Public Sub Scope_RecordsBothChannelsIntoItsWindow()
+        Bus.Poke(m, &HFF0C, &H12)
+        Bus.Poke(m, &HFF02, &H5)
+        Dim tim As New System.Windows.Forms.Timer
+        tim.Interval = 100
+        Dim p As New ParamScope(dic, m, tim)
+        tim.Start()
+        p.ParamActive()
+        p.CB_Kanal1.SelectedItem = "n(ist)"
+        p.CB_Kanal2.SelectedItem = "m(soll)"
+        Bus.Pump(3000)
+        tim.Stop()
+        Assert.Equal(&HC, Bus.Peek(m, &HFF40))
+        Assert.Equal(&H2, Bus.Peek(m, &HFF41))
+        Dim ch1(), ch2() As Integer
+        Dim w As WinScope = Application.OpenForms.OfType(Of WinScope)().First()
+        w.GetPlottedData(ch1, ch2)
+        Assert.All(ch1, Sub(v) Assert.Equal(&H12, v))
+        Assert.All(ch2, Sub(v) Assert.Equal(&H5, v))
+        Assert.Equal(1, p.ParamDo(3))
+        p.ParamDo(2)
+        Assert.Equal(2, p.ParamDo(3))
+        p.ParamDeactive()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         m.close()
     End Sub
