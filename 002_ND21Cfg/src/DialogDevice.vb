@@ -89,6 +89,8 @@ Public Class DialogDevice
 
         If state Then
             SetConnection(net, addr)
+            ' under Mono a Close of this key elsewhere invalidates the kept handle
+            Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
             Key.SetValue("NetAddr", addr)
         End If
     End Sub
@@ -110,6 +112,8 @@ Public Class DialogDevice
 
         If state Then
             SetConnection(net, addr)
+            ' under Mono a Close of this key elsewhere invalidates the kept handle
+            Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
             Key.SetValue("NetSystem", net)
         End If
     End Sub

@@ -102,6 +102,8 @@ Partial Public Class DialogIpKonfig
             IpAdrAkt = TextBox1.Text
             If state Then
                 ' Only an accepted address is written to the registry.
+                ' under Mono a Close of this key elsewhere invalidates the kept handle
+                Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
                 Key.SetValue("IpAdresse", IpAdrAkt)
             End If
             If String.Compare(IpAdrAkt, LocalIp) = 0 Then

@@ -46,6 +46,8 @@ Public Class DialogZykluszeit
         ' The flag is still False while ParamInit loads the stored value, so startup does not
         ' write it back.
         If (m_bRegistryOpen = True) Then
+            ' under Mono a Close of this key elsewhere invalidates the kept handle
+            Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
             Key.SetValue("ZyklusZeit", CycleTime)
         End If
     End Sub

@@ -111,6 +111,16 @@ Public Class Bus
         End Try
     End Sub
 
+    ' a key press as the user types it into a text box
+    Public Shared Sub Press(ByVal c As Control, ByVal k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {New KeyEventArgs(k)})
+    End Sub
+
+    ' what the user does with the mouse: OnClick (a check box toggles, then Click runs), OnScroll
+    Public Shared Sub Raise(ByVal c As Control, ByVal sOn As String)
+        c.GetType().GetMethod(sOn, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Type() {GetType(EventArgs)}, Nothing).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
     ' lets the program's timers run for the given time
     Public Shared Sub Pump(ByVal iMs As Integer)
         Dim t As Date = Now.AddMilliseconds(iMs)

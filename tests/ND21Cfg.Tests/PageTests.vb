@@ -14,16 +14,6 @@ Public Class PageTests
         Return page
     End Function
 
-    ' a key press as the user types it into a text box
-    Private Shared Sub Press(ByVal c As Control, ByVal k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, New Object() {New KeyEventArgs(k)})
-    End Sub
-
-    ' what the user does with the mouse: OnClick (a check box toggles, then Click runs), OnScroll
-    Private Shared Sub Raise(ByVal c As Control, ByVal sOn As String)
-        c.GetType().GetMethod(sOn, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Type() {GetType(EventArgs)}, Nothing).Invoke(c, New Object() {EventArgs.Empty})
-    End Sub
-
     <Fact>
     Public Sub Info_RefreshReadsTheDriveDataFromTheEEPROM()
         For Each b As Integer() In {New Integer() {1, &H12}, New Integer() {2, &H34}, New Integer() {3, &H56}, New Integer() {5, 10}, New Integer() {6, 0}, New Integer() {8, 0}, New Integer() {12, &H11}}
@@ -76,7 +66,7 @@ Public Class PageTests
         p.BN_Symetry.PerformClick()
         Bus.Cycle(p, m)
         Assert.Equal(1000, Bus.Peek(m, &HFF6E, C_NBMap.E_ObjSize.ND_WORD))
-        Raise(p.CB_Active, "OnClick")
+        Bus.Raise(p.CB_Active, "OnClick")
         Bus.Cycle(p, m)
         Assert.Equal(&H7FFF, Bus.Peek(m, &HFF6C, C_NBMap.E_ObjSize.ND_WORD))
         Assert.False(p.CB_Active.Checked)
@@ -94,7 +84,7 @@ Public Class PageTests
         Assert.Equal("0x0010", p.LB_iKp.Text)
         Assert.Equal("0x0005", p.LB_iKi.Text)
         p.TB_iKp.Value = &H20
-        Raise(p.TB_iKp, "OnScroll")
+        Bus.Raise(p.TB_iKp, "OnScroll")
         p.BN_WriteToEEP.PerformClick()
         Bus.Cycle(p, m, 30)
         Bus.Poke(m, &HFD88, 65)
@@ -121,7 +111,7 @@ Public Class PageTests
         Dim p As ParamLageregler = Show(New ParamLageregler(dic, m))
         Assert.False(p.CB_LageReglerAktiv.Checked)
         Assert.Equal(32, p.TB_LKp.Value)
-        Raise(p.CB_LageReglerAktiv, "OnClick")
+        Bus.Raise(p.CB_LageReglerAktiv, "OnClick")
         Bus.Cycle(p, m)
         Assert.Equal(&H41, Bus.Peek(m, &HFF62))
         Assert.True(p.CB_LageReglerAktiv.Checked)
@@ -186,13 +176,13 @@ Public Class PageTests
         Dim p As ParamRAMEditor = Show(New ParamRAMEditor(dic, m))
         Assert.Equal(1, p.VisibleAbUserLevel)
         p.TB_Address.Text = "FF6C"
-        Press(p.TB_Address, Keys.Enter)
+        Bus.Press(p.TB_Address, Keys.Enter)
         p.DUD_Size.SelectedIndex = 1
         Bus.Cycle(p, m)
         Assert.Equal("1234", p.TB_Value.Text)
         Assert.Equal("nRampe+", p.LB_Name.Text)
         p.TB_Value.Text = "0BCD"
-        Press(p.TB_Value, Keys.Enter)
+        Bus.Press(p.TB_Value, Keys.Enter)
         Bus.Cycle(p, m)
         Assert.Equal(&HBCD, Bus.Peek(m, &HFF6C, C_NBMap.E_ObjSize.ND_WORD))
     End Sub
@@ -205,7 +195,7 @@ Public Class PageTests
         Dim tb As TextBox = p.Controls.OfType(Of TextBox)().First(Function(c) c.Name = "1")
         Assert.Equal("77", tb.Text)
         tb.Text = "12"
-        Press(tb, Keys.Enter)
+        Bus.Press(tb, Keys.Enter)
         Bus.Cycle(p, m)
         Assert.Equal(12, Bus.Peek(m, &HFF70))
     End Sub
