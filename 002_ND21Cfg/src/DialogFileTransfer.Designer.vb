@@ -33,10 +33,12 @@ Partial Public Class DialogFileTransfer
         Me.BN_Close.Name = "BN_Close"
         Me.BN_Close.Size = New System.Drawing.Size(88, 24)
         Me.BN_Close.TabIndex = 1
+        Me.BN_Close.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.BN_Close.Text = "Close"
         '
         'DialogFileTransfer
         '
+        Me.AcceptButton = Me.BN_Close
         Me.ClientSize = New System.Drawing.Size(400, 116)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.LB_Status, Me.BN_Close})
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow

@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 ' Parameter (READ_WRITE-Register &HFF60..&HFF7F) aus dem Antrieb in eine Datei sichern
 ' oder aus einer Datei in den Antrieb laden. Die Übertragung läuft über die Tabelle
 ' LOCAL_DATA im Takt des Haupttimers.
@@ -156,12 +154,4 @@ Partial Public Class DialogFileTransfer
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL_DATA, -1)
     End Sub
 
-    Private Sub BN_Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BN_Close.Click
-        Me.Hide()
-    End Sub
-
-    Private Sub DialogFileTransfer_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
-        e.Cancel = True
-        Me.Hide()
-    End Sub
 End Class

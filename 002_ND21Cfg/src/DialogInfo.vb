@@ -15,13 +15,15 @@ Partial Public Class DialogInfo
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ' The result ends ShowDialog; under Mono a bare Hide leaves the main window disabled.
+        Me.DialogResult = DialogResult.OK
         Me.Hide()
     End Sub
 
     Private Sub DialogInfo_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
-        ' Cancelling keeps this instance usable; Hide still ends ShowDialog, so the window can be
-        ' shown again.
-        e.Cancel = True
+        ' A modal form is only hidden by Close, so the instance stays usable; cancelling there
+        ' would leave the main window disabled under Mono. A modeless one is hidden instead.
+        e.Cancel = Not Me.Modal
         Me.Hide()
     End Sub
 

@@ -46,13 +46,14 @@ Partial Public Class DialogIpKonfig
     ' Ereignis zum Auslösen des konstruktors
     ' bei Aufruf wird, Dialog immer geladen.
     Private Sub DialogIpKonfig_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles MyBase.Closing
-        ' Closing is always cancelled, so the form is only hidden and can be shown again. It stays
+        ' The form is only hidden and can be shown again (a modal one by Close itself). It stays
         ' open with a warning while the box holds an address that was not accepted.
         e.Cancel = True
         If Not String.Compare(TextBox1.Text, IpAdrAkt) = 0 Then
             Dim mgr As New Resources.ResourceManager("ND21Cfg.MessageMBX", GetType(C_Dictionary).Assembly)
             MessageBox.Show(mgr.GetString("CancelCloseDiaIP"), "", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
+            e.Cancel = Not Me.Modal
             Me.Hide()
         End If
     End Sub
@@ -65,6 +66,7 @@ Partial Public Class DialogIpKonfig
             ChkBxLocal.Checked = True
         End If
 
+        Me.DialogResult = DialogResult.Cancel
         Me.Hide()
     End Sub
 
@@ -109,6 +111,7 @@ Partial Public Class DialogIpKonfig
             If String.Compare(IpAdrAkt, LocalIp) = 0 Then
                 ChkBxLocal.Checked = True
             End If
+            Me.DialogResult = DialogResult.OK
             Me.Hide()
         Else
             Dim mgr As New Resources.ResourceManager("ND21Cfg.MessageMBX", GetType(C_Dictionary).Assembly)

@@ -26,8 +26,9 @@ Public Class DialogZykluszeit
     End Function
 
     Private Sub DialogZykluszeit_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        ' Cancel the close and hide instead, so the same instance can be shown again.
-        e.Cancel = True
+        ' A modal form is only hidden by Close, so the same instance can be shown again; a
+        ' modeless one is hidden instead.
+        e.Cancel = Not Me.Modal
         Me.Hide()
     End Sub
 

@@ -61,4 +61,19 @@ Public Class DialogTests
         Assert.Equal(9, Bus.Peek(m, &HFF70))
         m.close()
     End Sub
+
+    <Fact>
+    Public Sub ClosedDialogs_GiveTheMainWindowBack()
+        Dim m As C_NBMap = Bus.Connect(0)
+        Dim main As New Form
+        main.Show()
+        Bus.Answering(Sub(f) CType(f, DialogInfo).Button1.PerformClick(), Sub() Call New DialogInfo().MyShowDialog())
+        Assert.True(main.Enabled)
+        Dim dia As New DialogZykluszeit(m)
+        Bus.Answering(Sub(f) f.Close(), Sub() dia.ShowDialog())
+        Assert.True(main.Enabled)
+        Assert.False(dia.IsDisposed)
+        main.Close()
+        m.close()
+    End Sub
 End Class
