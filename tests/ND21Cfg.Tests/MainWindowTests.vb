@@ -31,6 +31,13 @@ Public Class MainWindowTests
         Assert.Equal(129, Bus.Peek(m, &HFF00))
         Assert.False(w.CB_Start.Checked)
         Assert.False(w.CB_Freigabe.Checked)
+        ' start clears bit 7, delete error writes 44800, which shows as no error
+        Bus.Raise(w.CB_Start, "OnClick")
+        w.BN_DeleteError.PerformClick()
+        Bus.Pump(1000)
+        Assert.Equal(1, Bus.Peek(m, &HFF00))
+        Assert.True(w.CB_Start.Checked)
+        Assert.Equal("---", w.SBP_Error.Text)
         w.Close()
         m.close()
     End Sub
