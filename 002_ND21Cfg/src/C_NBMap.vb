@@ -387,6 +387,8 @@ Public Class C_NBMap
 
                     End If
 
+                    System.Threading.Thread.Sleep(500)
+
                 Next
 
                 If ClientSocket.Connected = False Then

@@ -37,7 +37,7 @@ Module NBServer
 
         Dim Key As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Evteza\NBServer")
         Key.SetValue("TCPPort", Port)
-        Key.SetValue("ServerLocation", "mono " & System.Reflection.Assembly.GetExecutingAssembly().Location & " " & String.Join(" ", args))
+        Key.SetValue("ServerLocation", "mono " & System.Reflection.Assembly.GetExecutingAssembly().Location & " " & String.Join(" ", Array.FindAll(args, Function(a) a <> "-STARTSERVER")))
         Key.Close()
         Console.WriteLine("NBServer: listening on 127.0.0.1:" & Port & ", " & Drives & " drives")
 
