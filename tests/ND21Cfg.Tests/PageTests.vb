@@ -198,6 +198,19 @@ Public Class PageTests
         Bus.Press(tb, Keys.Enter)
         Bus.Cycle(p, m)
         Assert.Equal(12, Bus.Peek(m, &HFF70))
+
+        ' row 2 through the register dialog: filter, address view and search
+        Bus.Answering(Sub(f)
+                          Dim reg As DialogRegister = CType(f, DialogRegister)
+                          reg.RB_Variable.PerformClick()
+                          Bus.Raise(reg.CB_NachAddr, "OnClick")
+                          reg.TB_Auswahl.Text = "FF0C"
+                          reg.BN_Accept.PerformClick()
+                      End Sub, Sub() Bus.Raise(p.Controls.OfType(Of Button)().First(Function(c) c.Name = "2"), "OnClick"))
+        Assert.Equal("n(ist)", p.Controls.OfType(Of Button)().First(Function(c) c.Name = "2").Text)
+        Bus.Poke(m, &HFF0C, &HFFFE, C_NBMap.E_ObjSize.ND_WORD)
+        Bus.Cycle(p, m)
+        Assert.Equal("-2", p.Controls.OfType(Of TextBox)().First(Function(c) c.Name = "2").Text)
     End Sub
 
     <Fact>
