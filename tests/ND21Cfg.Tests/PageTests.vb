@@ -233,6 +233,20 @@ Public Class PageTests
         w.GetPlottedData(ch1, ch2)
         Assert.All(ch1, Sub(v) Assert.Equal(&H12, v))
         Assert.All(ch2, Sub(v) Assert.Equal(&H5, v))
+
+        ' preset 1 keeps the channels and the note
+        p.TB_Note.Text = "n and m"
+        Bus.Raise(p.BN_Save, "OnClick")
+        p.CB_Kanal1.SelectedItem = "ia(ist)"
+        p.NUD_Setting.Value = 2
+        Assert.Equal("", p.TB_Note.Text)
+        p.NUD_Setting.Value = 1
+        Assert.Equal("n and m", p.TB_Note.Text)
+        Bus.Raise(p.BN_Load, "OnClick")
+        tim.Start()
+        Bus.Pump(1500)
+        tim.Stop()
+        Assert.Equal(&HC, Bus.Peek(m, &HFF40))
         Assert.Equal(1, p.ParamDo(3))
         p.ParamDo(2)
         Assert.Equal(2, p.ParamDo(3))
