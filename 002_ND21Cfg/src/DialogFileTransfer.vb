@@ -81,14 +81,11 @@ Partial Public Class DialogFileTransfer
             For Each sLine In System.IO.File.ReadAllLines(sFile)
                 sField = sLine.Split(ControlChars.Tab)
                 If sField.Length >= 3 Then
-                    Try
-                        iAddr = Convert.ToInt32(sField(1).Trim, 16)
-                    Catch ex As Exception
-                        iAddr = -1
-                    End Try
+                    iAddr = Dic.Hex2Int(16, sField(1).Trim)
                     rd = Dic.RegisterByAddress(iAddr, C_Dictionary.E_AccessLevel.REG_PRIVATE, C_Dictionary.E_AccessType.READ_WRITE)
                     If Params.Contains(rd) Then
-                        iValue = Convert.ToInt32(sField(2).Trim, 16)
+                        iValue = Dic.Hex2Int(rd.RegSize, sField(2).Trim)
+                        If iValue = -1 Then Throw New FormatException("Value " & sField(2) & " of " & rd.Name & " is not hex.")
                         Found.Add(rd)
                         Values.Add(iValue)
                     End If
