@@ -1,4 +1,4 @@
-Imports Microsoft.Win32
+﻿Imports Microsoft.Win32
 
 Public Class C_Dictionary
 
@@ -854,11 +854,14 @@ Public Class C_Dictionary
         'sValue  : String; Zu wandelnder Hex String
         'iOutInt : Int   ; Rückmelde Integerresultat
         '--------------------------------------------------------------------------------
+        ' Text that is not hex reports -1 through Status when the caller passes 1; otherwise the
+        ' conversion error is thrown, and the caller writes nothing.
         Dim iOutInt As Integer
         Try
-            iOutInt = CInt("&H" + sValue)
+            iOutInt = Convert.ToInt32(sValue, 16)
         Catch ex As Exception
-            If Status = 1 Then Status = -1
+            If Status <> 1 Then Throw
+            Status = -1
             Return -1
         End Try
 

@@ -1645,7 +1645,8 @@ Public Class C_NBMap
 
             Stream(pos + i) = CInt(Value) And &HFF
 
-            Value = Fix(Value / 256)
+            ' Floor keeps a negative value in two's complement: -1 gives FF FF FF FF.
+            Value = Math.Floor(Value / 256)
 
         Next i
 

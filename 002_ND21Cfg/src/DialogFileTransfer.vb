@@ -85,7 +85,6 @@ Partial Public Class DialogFileTransfer
                     rd = Dic.RegisterByAddress(iAddr, C_Dictionary.E_AccessLevel.REG_PRIVATE, C_Dictionary.E_AccessType.READ_WRITE)
                     If Params.Contains(rd) Then
                         iValue = Dic.Hex2Int(rd.RegSize, sField(2).Trim)
-                        If iValue = -1 Then Throw New FormatException("Value " & sField(2) & " of " & rd.Name & " is not hex.")
                         Found.Add(rd)
                         Values.Add(iValue)
                     End If

@@ -44,7 +44,7 @@ Public Class ParamMonitor
             ' The row number is stored as the control name; every handler converts sender.Name
             ' back to the row index, so these names must stay plain numbers.
             LB_Name(i).Name = i.ToString
-            LB_Name(i).Size = New System.Drawing.Size(110, 20)
+            LB_Name(i).Size = New System.Drawing.Size(110, 22)
             LB_Name(i).TabIndex = i
             LB_Name(i).Text = "..."
             LB_Name(i).TextAlign = System.Drawing.ContentAlignment.MiddleCenter

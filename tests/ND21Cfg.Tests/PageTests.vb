@@ -188,6 +188,26 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub RAMEditor_WritesA32BitValueFrom80000000AndIgnoresTextThatIsNotHex()
+        Dim p As ParamRAMEditor = Show(New ParamRAMEditor(dic, m))
+        p.TB_Address.Text = "FE80"
+        Bus.Press(p.TB_Address, Keys.Enter)
+        p.DUD_Size.SelectedIndex = 2
+        p.TB_Value.Text = "A1B2C3D4"
+        Bus.Press(p.TB_Value, Keys.Enter)
+        Bus.Cycle(p, m)
+        Assert.Equal(&HA1B2C3D4, Bus.Peek(m, &HFE80, C_NBMap.E_ObjSize.ND_LONG))
+        p.TB_Value.Text = "XYZ"
+        Bus.Press(p.TB_Value, Keys.Enter)
+        p.TB_Address.Text = "ZZ"
+        Bus.Press(p.TB_Address, Keys.Enter)
+        Bus.Cycle(p, m)
+        Assert.Equal(&HA1B2C3D4, Bus.Peek(m, &HFE80, C_NBMap.E_ObjSize.ND_LONG))
+        Assert.Equal("FE80", p.TB_Address.Text)
+        Assert.Equal("A1B2C3D4", p.TB_Value.Text)
+    End Sub
+
+    <Fact>
     Public Sub Monitor_ShowsAndEditsThePickedRegisters()
         Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg\ParamMonitor").SetValue("1", "nKp")
         Bus.Poke(m, &HFF70, 77)
