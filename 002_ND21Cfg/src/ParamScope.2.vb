@@ -118,9 +118,9 @@ Partial Public Class ParamScope
             ' The export always writes 128 samples, so both plotted arrays must hold at least 128
             ' entries.
             For iCnt = 0 To 127
-                ' Channel 1 is the high byte and channel 2 the low byte; for example, 0x12 and
-                ' 0x34 give 4660.
-                dataSourceString &= (iCnt * iTimeBase).ToString("0.00") & TAB & ValueToString(ipltData0(iCnt) * 256 + ipltData1(iCnt), eKanalTyp1) & CR
+                ' WinScope puts the whole 16-bit sample into both channels; for example, 0x1234
+                ' gives 4660.
+                dataSourceString &= (iCnt * iTimeBase).ToString("0.00") & TAB & ValueToString(ipltData0(iCnt), eKanalTyp1) & CR
             Next
         Else
             dataSourceString &= "8 Bits Data" & CR
@@ -542,9 +542,11 @@ Partial Public Class ParamScope
         Dim iDev As Integer
         Dim regDef As C_Dictionary.RegisterDefinition
 
-        ' The "..." entry opens the register dialog; cancelling it leaves the current text to be
-        ' looked up below.
+        ' The "..." entry opens the register dialog. The box first goes back to the previous
+        ' register, so a restart of the record while the dialog is open does not open it again;
+        ' cancelling it leaves that register to be looked up below.
         If cbComboBox.SelectedItem = "..." Then
+            cbComboBox.SelectedItem = m_sOldSelection
             If Dic.DiaReg.ShowDialog(m_sOldSelection) = Windows.Forms.DialogResult.OK Then
                 Dim sText As String = Dic.DiaReg.Selection.Name
                 Select Case sText
@@ -639,7 +641,7 @@ Partial Public Class ParamScope
         If CB_16Bit.Checked Then
 
             ' Channel 1 samples the register's base address and channel 2 the address one higher,
-            ' which the export joins into one 16-bit value.
+            ' which WinScope joins into one 16-bit value.
             CB_Lupe2.Checked = True
             CB_Lupe1.Checked = False
             SetChannel(CB_Kanal1, 4, CB_Lupe1)

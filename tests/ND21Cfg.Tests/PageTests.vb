@@ -237,11 +237,7 @@ Public Class PageTests
     Public Sub Scope_RecordsBothChannelsIntoItsWindow()
         Bus.Poke(m, &HFF0C, &H12)
         Bus.Poke(m, &HFF02, &H5)
-        Dim tim As New System.Windows.Forms.Timer
-        tim.Interval = 100
-        Dim p As New ParamScope(dic, m, tim)
-        tim.Start()
-        p.ParamActive()
+        Dim p As ParamScope = ShowScope()
         p.CB_Kanal1.SelectedItem = "n(ist)"
         p.CB_Kanal2.SelectedItem = "m(soll)"
         Bus.Pump(3000)
@@ -249,7 +245,7 @@ Public Class PageTests
         Assert.Equal(&HC, Bus.Peek(m, &HFF40))
         Assert.Equal(&H2, Bus.Peek(m, &HFF41))
         Dim ch1(), ch2() As Integer
-        Dim w As WinScope = Application.OpenForms.OfType(Of WinScope)().First()
+        Dim w As WinScope = Application.OpenForms.OfType(Of WinScope)().Last()
         w.GetPlottedData(ch1, ch2)
         Assert.All(ch1, Sub(v) Assert.Equal(&H12, v))
         Assert.All(ch2, Sub(v) Assert.Equal(&H5, v))
@@ -272,6 +268,60 @@ Public Class PageTests
         Assert.Equal(2, p.ParamDo(3))
         p.ParamDeactive()
     End Sub
+
+    <Fact>
+    Public Sub Scope_ARegisterChosenThroughTheDialogReachesTheChannel()
+        Dim p As ParamScope = ShowScope()
+        For Each bTake As Boolean In {True, False}
+            Dim n As Integer = 0
+            ' the record restarts while the dialog is open, and the list counts as dropped down
+            ' while its pick is handled, as under Mono
+            Bus.Answering(Sub(f)
+                              n += 1
+                              If n < 15 Then Exit Sub
+                              Dim reg As DialogRegister = CType(f, DialogRegister)
+                              If Not bTake Then reg.BN_Abort.PerformClick() : Exit Sub
+                              reg.RB_Variable.PerformClick()
+                              Bus.Raise(reg.CB_NachAddr, "OnClick")
+                              reg.TB_Auswahl.Text = "FF01"
+                              reg.BN_Accept.PerformClick()
+                          End Sub, Sub()
+                                       p.CB_Kanal1.DroppedDown = True
+                                       p.CB_Kanal1.SelectedItem = "..."
+                                       p.CB_Kanal1.DroppedDown = False
+                                   End Sub)
+            Bus.Pump(1000)
+            Assert.Equal("mmax", p.CB_Kanal1.Text)
+            Assert.Equal(1, Bus.Peek(m, &HFF40))
+        Next
+        tim.Stop()
+        p.ParamDeactive()
+    End Sub
+
+    <Fact>
+    Public Sub Scope_16BitCopyListsTheSampledValues()
+        Bus.Poke(m, &HFF0C, &H1234, C_NBMap.E_ObjSize.ND_WORD)
+        Dim p As ParamScope = ShowScope()
+        p.CB_Kanal1.SelectedItem = "n(ist)"
+        Bus.Raise(p.CB_16Bit, "OnClick")
+        Bus.Pump(3000)
+        tim.Stop()
+        p.Copy()
+        Dim sRows() As String = Clipboard.GetText().Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Contains("16 Bits Data", sRows)
+        Assert.All(sRows.Skip(sRows.Length - 128), Sub(r) Assert.EndsWith(vbTab & "4660", r))
+        p.ParamDeactive()
+    End Sub
+
+    Private ReadOnly tim As New System.Windows.Forms.Timer With {.Interval = 100}
+
+    ' the Scope page on the main timer, as MainWindow shows it
+    Private Function ShowScope() As ParamScope
+        Dim p As New ParamScope(dic, m, tim)
+        tim.Start()
+        p.ParamActive()
+        Return p
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         m.close()
