@@ -594,6 +594,8 @@ Public Class C_NBMap
 
             If mi < E_MainIndex.MAX Then
 
+                table(mi).valid = False
+
                 For si = 0 To table(mi).maxSubIndex
 
                     table(mi).slot(si).writeDone = False

@@ -137,6 +137,7 @@ Partial Public Class DialogIpKonfig
         End Try
         state = True
         TextBox1.Text = IpAdrAkt
+        ChkBxLocal.Checked = (String.Compare(IpAdrAkt, LocalIp) = 0)
     End Sub
 
 #End Region

@@ -53,6 +53,13 @@ Partial Public Class MainWindow
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            ' The dialogs are only hidden when closed, so they are disposed here and not left to
+            ' their finalizers.
+            dia_device.Dispose()
+            dia_MainTimer.Dispose()
+            dia_IpKonf.Dispose()
+            dia_Info.Dispose()
+            dia_FileTransfer.Dispose()
         End If
         ' The mapping is closed on every Dispose call, before the base form is disposed.
         map.close()

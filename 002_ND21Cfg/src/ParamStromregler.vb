@@ -102,7 +102,7 @@ Public Class ParamStromregler
                     If m_iIKp < 0 Then
                         Me.TB_iKp.Value = Me.TB_iKp.Minimum
                         Me.TB_iKp.BackColor = Color.Yellow
-                    ElseIf m_iIKp > 1023 Then
+                    ElseIf m_iIKp > Me.TB_iKp.Maximum Then
                         Me.TB_iKp.Value = Me.TB_iKp.Maximum
                         Me.TB_iKp.BackColor = Color.Yellow
                     Else

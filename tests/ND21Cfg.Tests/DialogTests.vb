@@ -63,6 +63,25 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub IpAddress_DialogShowsTheStoredAddressAndClosesUnchangedWithoutAWarning()
+        Dim m As C_NBMap = Bus.Connect(0)
+        Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg").SetValue("IpAdresse", "127.0.0.2")
+        Dim dia As New DialogIpKonfig(m)
+        Dim bWarned As Boolean
+        dia.Show()
+        Assert.Equal("127.0.0.2", dia.TextBox1.Text)
+        Assert.False(dia.ChkBxLocal.Checked)
+        Bus.Answering(Sub(f)
+                          bWarned = True
+                          f.Close()
+                      End Sub, Sub() dia.Close())
+        Assert.False(bWarned)
+        Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg").DeleteValue("IpAdresse")
+        dia.Dispose()
+        m.close()
+    End Sub
+
+    <Fact>
     Public Sub ClosedDialogs_GiveTheMainWindowBack()
         Dim m As C_NBMap = Bus.Connect(0)
         Dim main As New Form

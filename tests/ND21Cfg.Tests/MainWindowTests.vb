@@ -43,6 +43,27 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub IpAddressOK_KeepsTheChosenBusAndDrive()
+        Dim k As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
+        k.SetValue("NetSystem", 1)
+        k.SetValue("NetAddr", 2)
+        k.Close()
+        Try
+            Dim w As MainWindow = Start()
+            Bus.Answering(Sub(f) Bus.Raise(CType(f, DialogIpKonfig).OkBtn, "OnClick"), Sub() w.MenuItem99.PerformClick())
+            Bus.Pump(1500)
+            Assert.Equal("COM2", w.SBP_NET.Text)
+            Assert.Equal("2", w.SBP_Adresse.Text)
+            w.Close()
+        Finally
+            k = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
+            k.SetValue("NetSystem", 0)
+            k.SetValue("NetAddr", 0)
+            k.DeleteValue("IpAdresse", False)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LanguageMenu_GermanTextsAfterTheRestart()
         Dim w As MainWindow = Start()
         Bus.Answering(Sub(f) f.Close(), Sub() w.MenuItem13.PerformClick())

@@ -93,6 +93,18 @@ Public Class PageTests
     End Sub
 
     <Fact>
+    Public Sub CurrentController_PinsAKpAboveTheSlidersRange()
+        Bus.WriteEeprom(m, 12, &H24)
+        Bus.WriteEeprom(m, 65, &H10)
+        Bus.WriteEeprom(m, 67, &H40)
+        Dim p As ParamStromregler = Show(New ParamStromregler(dic, m))
+        Bus.Cycle(p, m, 30)
+        Assert.Equal("0x0110", p.LB_iKp.Text)
+        Assert.Equal(p.TB_iKp.Maximum, p.TB_iKp.Value)
+        Assert.Equal(Color.Yellow, p.TB_iKp.BackColor)
+    End Sub
+
+    <Fact>
     Public Sub SpeedController_ShowsGainsAndMarksAZeroKp()
         Bus.Poke(m, &HFF70, 64)
         Bus.Poke(m, &HFF71, 200)
