@@ -183,7 +183,7 @@ Public Class PageTests
     End Sub
 
     <Fact>
-    Public Sub RAMEditor_AddressSizeAndValueInHex()
+    Public Sub RAMEditor_AddressSizeAndValueInHexAndTextThatIsNotHexIgnored()
         Bus.Poke(m, &HFF6C, &H1234, C_NBMap.E_ObjSize.ND_WORD)
         Dim p As ParamRAMEditor = Show(New ParamRAMEditor(dic, m))
         Assert.Equal(1, p.VisibleAbUserLevel)
@@ -197,11 +197,8 @@ Public Class PageTests
         Bus.Press(p.TB_Value, Keys.Enter)
         Bus.Cycle(p, m)
         Assert.Equal(&HBCD, Bus.Peek(m, &HFF6C, C_NBMap.E_ObjSize.ND_WORD))
-    End Sub
 
-    <Fact>
-    Public Sub RAMEditor_WritesA32BitValueFrom80000000AndIgnoresTextThatIsNotHex()
-        Dim p As ParamRAMEditor = Show(New ParamRAMEditor(dic, m))
+        ' 32 bit from 80000000, then text that is not hex writes nothing
         p.TB_Address.Text = "FE80"
         Bus.Press(p.TB_Address, Keys.Enter)
         p.DUD_Size.SelectedIndex = 2
