@@ -246,6 +246,10 @@ Public Class C_NBMap
 
         BufferSize = 2 ^ 15
 
+        ' a socket left by an earlier open that failed is released first
+
+        If Not ClientSocket Is Nothing Then ClientSocket.Close()
+
         Try
 
             ClientSocket = New System.Net.Sockets.Socket(Net.Sockets.AddressFamily.InterNetwork, Net.Sockets.SocketType.Stream, Net.Sockets.ProtocolType.Tcp)
@@ -580,9 +584,9 @@ Public Class C_NBMap
         Dim mi As E_MainIndex
         Dim si As Integer
 
-        'close socket
+        'close socket, also one whose peer has dropped the connection
 
-        If ClientSocket.Connected = True Then
+        If Not ClientSocket Is Nothing Then
 
             ClientSocket.Close()
 
@@ -708,9 +712,7 @@ Public Class C_NBMap
 
                         table(mi).slot(si).ClrBitData = 0
 
-                    End If
-
-                    If table(mi).slot(si).SetBitData <> 0 Then
+                    ElseIf table(mi).slot(si).SetBitData <> 0 Then
 
                         ReadWriteMode = 11
 
@@ -754,9 +756,12 @@ Public Class C_NBMap
 
         Try
 
-            ClientSocket.Send(SendBuf, 25, System.Net.Sockets.SocketFlags.None)
+            ' Counted before the send and interlocked, as replies count down on the receive
+            ' thread, this one maybe at once
 
-            SentCount(mi) += 1
+            Threading.Interlocked.Increment(SentCount(mi))
+
+            ClientSocket.Send(SendBuf, 25, System.Net.Sockets.SocketFlags.None)
 
         Catch exc As Exception
 
@@ -767,6 +772,10 @@ Public Class C_NBMap
             Return -6005
 
         End Try
+
+        ' bits to set that waited behind a clear of the same flag go out in a telegram of their own
+
+        If WriteFlag = True And table(mi).slot(si).ObjSize = E_ObjSize.ND_FLAG And table(mi).slot(si).SetBitData <> 0 Then Return sendSlot(mi, si, True)
 
         Return 0
 
@@ -802,7 +811,9 @@ Public Class C_NBMap
 
         '---<Clear error message for new request>---
 
-        If ClientSocket.Connected = False Then
+        ' No socket at all when open failed before making one (no server port in the registry)
+
+        If ClientSocket Is Nothing OrElse ClientSocket.Connected = False Then
 
             SentCount(mi) = 0
 
@@ -907,18 +918,32 @@ Public Class C_NBMap
 
         Static iReceivedSum As Integer
 
-        Dim tlgType, iHeadSize As Integer
+        Dim tlgType, iHeadSize, iReceived As Integer
 
         Try
 
 
-            iReceivedSum += ClientSocket.EndReceive(ar)
+            iReceived = ClientSocket.EndReceive(ar)
 
         Catch
 
             Exit Sub
 
         End Try
+
+        ' No bytes: the server has closed the connection, so it is closed here too.
+
+        If iReceived = 0 Then
+
+            iReceivedSum = 0
+
+            close()
+
+            Exit Sub
+
+        End If
+
+        iReceivedSum += iReceived
 
         If iReceivedSum <> 25 Then
 
@@ -995,15 +1020,29 @@ Public Class C_NBMap
 
         Static iReceivedSum As Integer
 
+        Dim iReceived As Integer
+
         Try
 
-            iReceivedSum += ClientSocket.EndReceive(ar)
+            iReceived = ClientSocket.EndReceive(ar)
 
         Catch
 
             Exit Sub
 
         End Try
+
+        If iReceived = 0 And TailData.Length > 0 Then
+
+            iReceivedSum = 0
+
+            close()
+
+            Exit Sub
+
+        End If
+
+        iReceivedSum += iReceived
 
         If iReceivedSum <> TailData.Length Then
 
@@ -1043,6 +1082,10 @@ Public Class C_NBMap
         If mi < 0 Or mi >= E_MainIndex.MAX Then
 
             logPrintf("C_NBMap: Error Code: receive telegram for invalid main index " & mi)
+
+            ' counted on the spare entry MAX, which no table uses
+
+            mi = E_MainIndex.MAX
 
             ErrCount(mi) += 1
 
@@ -1221,7 +1264,7 @@ Public Class C_NBMap
 
         End If
 
-        SentCount(mi) -= 1
+        Threading.Interlocked.Decrement(SentCount(mi))
 
         'If something is wrong it stays NOT VALID!
         If SentCount(mi) = 0 And ErrCount(mi) = 0 And ClientSocket.Connected = True Then
@@ -1358,6 +1401,7 @@ Public Class C_NBMap
         table(mi).slot(si).newWriteData = True
 
         table(mi).slot(si).SetBitData = table(mi).slot(si).SetBitData Or data
+        table(mi).slot(si).ClrBitData = table(mi).slot(si).ClrBitData And Not data  ' the last call for a bit wins
 
         table(mi).slot(si).readObsolete = True
 
@@ -1378,6 +1422,7 @@ Public Class C_NBMap
         table(mi).slot(si).newWriteData = True
 
         table(mi).slot(si).ClrBitData = table(mi).slot(si).ClrBitData Or data
+        table(mi).slot(si).SetBitData = table(mi).slot(si).SetBitData And Not data
 
         table(mi).slot(si).readObsolete = True
 

@@ -28,6 +28,47 @@ Public Class NBMapTests
         m.ClrBitData(C_NBMap.E_MainIndex.GLOBAL, 1, &H1)
         Assert.True(Bus.Exchange(m, C_NBMap.E_MainIndex.GLOBAL))
         Assert.Equal(&HC0, Bus.Peek(m, &HFF00))
+        ' a clear and a set before the same send both reach the drive
+        m.ClrBitData(C_NBMap.E_MainIndex.GLOBAL, 1, &H40)
+        m.SetBitData(C_NBMap.E_MainIndex.GLOBAL, 1, &H1)
+        Assert.True(Bus.Exchange(m, C_NBMap.E_MainIndex.GLOBAL))
+        Assert.Equal(&H81, Bus.Peek(m, &HFF00))
+        m.close()
+    End Sub
+
+    <Fact>
+    Public Sub ReplyForNoTableIsPassedOver_AndAServerThatClosesLeavesTheMapIdle()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        ' a thread of its own, as the map's replies are handled on the thread pool
+        Dim server As New Threading.Thread(
+            Sub()
+                Using s As Net.Sockets.Socket = l.AcceptSocket()
+                    Dim b(24) As Byte
+                    s.NoDelay = True
+                    s.Send(New Byte(3) {})
+                    s.Receive(b, 4, Net.Sockets.SocketFlags.None)
+                    s.Send(New Byte(7) {})              ' version and COM status
+                    s.Receive(b, 25, Net.Sockets.SocketFlags.None)
+                    Dim bad() As Byte = b.Clone()
+                    bad(6) = 9                          ' a reply for main index 9, no table
+                    s.Send(bad)
+                    s.Send(b)                           ' then the request echoed as its reply
+                    Threading.Thread.Sleep(500)
+                End Using
+            End Sub)
+        server.Start()
+        Dim m As New C_NBMap(-1)
+        Assert.Equal(0, m.open("127.0.0.1", CType(l.LocalEndpoint, Net.IPEndPoint).Port))
+        m.setMaxIndex(C_NBMap.E_MainIndex.PARAMETER, 1)
+        m.setObj(C_NBMap.E_MainIndex.PARAMETER, 1, &HFF00, C_NBMap.E_ObjSize.ND_BYTE)
+        Assert.True(Bus.Exchange(m, C_NBMap.E_MainIndex.PARAMETER))
+        server.Join()
+        l.Stop()
+        Threading.Thread.Sleep(500)
+        Dim t As TimeSpan = Diagnostics.Process.GetCurrentProcess().TotalProcessorTime
+        Threading.Thread.Sleep(2000)
+        Assert.InRange((Diagnostics.Process.GetCurrentProcess().TotalProcessorTime - t).TotalSeconds, 0, 1)
         m.close()
     End Sub
 
