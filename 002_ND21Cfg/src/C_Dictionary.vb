@@ -221,10 +221,10 @@ Public Class C_Dictionary
 
         Dim sCurPwd As String
         sCurPwd = GetCurrentPassWord()
-        Select Case sCurPwd
-            Case "ND21EXPERT"
+        Select Case PswdHash(sCurPwd)
+            Case PswdHashLevel1
                 UserAccessLevel = E_AccessLevel.REG_PROTECTED
-            Case "SUPERNOVO"
+            Case PswdHashLevel2
                 UserAccessLevel = E_AccessLevel.REG_PRIVATE
             Case Else
                 UserAccessLevel = E_AccessLevel.REG_PUBLIC
@@ -566,10 +566,10 @@ Public Class C_Dictionary
     Private Sub UpdateMaxKeyLevel()
         Dim sCurPwd As String
         sCurPwd = GetCurrentPassWord()
-        Select Case sCurPwd
-            Case "ND21EXPERT"
+        Select Case PswdHash(sCurPwd)
+            Case PswdHashLevel1
                 UserAccessLevel = E_AccessLevel.REG_PROTECTED
-            Case "SUPERNOVO"
+            Case PswdHashLevel2
                 UserAccessLevel = E_AccessLevel.REG_PRIVATE
             Case Else
                 UserAccessLevel = E_AccessLevel.REG_PUBLIC
@@ -581,6 +581,15 @@ Public Class C_Dictionary
     Public DiaReg As DialogRegister
     Public MostImptReg() As String
     Private UserAccessLevel As E_AccessLevel
+
+    ' The level passwords stand in the program only as their salted PBKDF2 hashes (Base64).
+    Private Const PswdHashLevel1 As String = "s4hmXU/s6t/2MbRffusm/wQ/Yos="
+    Private Const PswdHashLevel2 As String = "wK7BlK6WHgB9J8lB/jVcO9FPLa8="
+
+    Private Shared Function PswdHash(ByVal sPswd As String) As String
+        Dim Salt As Byte() = System.Text.Encoding.ASCII.GetBytes("Evteza\ND21Cfg")
+        Return Convert.ToBase64String(New System.Security.Cryptography.Rfc2898DeriveBytes(sPswd, Salt, 10000).GetBytes(20))
+    End Function
 
     Public Function GetCurrentPassWord() As String
         Dim PswdKey As RegistryKey
@@ -595,7 +604,7 @@ Public Class C_Dictionary
         Catch ex As Exception
             sPswdEncrypt = String.Empty
         End Try
-        PswdKey.Close()
+        If Not PswdKey Is Nothing Then PswdKey.Close()
 
         sPswdDecrypt = PasswordDecryption(sPswdEncrypt)
         ind = sPswdDecrypt.IndexOf("*")
@@ -624,10 +633,10 @@ Public Class C_Dictionary
                     Return False
                 End If
                 'UserPassword bewertung im form
-                Select Case sEnteredPswd
-                    Case "ND21EXPERT"
+                Select Case PswdHash(sEnteredPswd)
+                    Case PswdHashLevel1
                         MessageBox.Show(myRM.GetString("Lev1Access"), myRM.GetString("PswdText"), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
-                    Case "SUPERNOVO"
+                    Case PswdHashLevel2
                         MessageBox.Show(myRM.GetString("Lev2Access"), myRM.GetString("PswdText"), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
                     Case Else
                         MessageBox.Show(myRM.GetString("WrongPswd"), myRM.GetString("PswdText"), MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1)
@@ -640,7 +649,7 @@ Public Class C_Dictionary
                 Catch e As Exception
                     bResult = False
                 End Try
-                PswdKey.Close()
+                If Not PswdKey Is Nothing Then PswdKey.Close()
             Else
                 bResult = False
             End If
@@ -657,7 +666,7 @@ Public Class C_Dictionary
             Catch ex As Exception
                 bResult = False
             End Try
-            PswdKey.Close()
+            If Not PswdKey Is Nothing Then PswdKey.Close()
         End If
         Call UpdateMaxKeyLevel()
         Return bResult
@@ -772,10 +781,10 @@ Public Class C_Dictionary
     Public Function GetCurrentUserLevel() As Integer
         Dim sCurPwd As String
         sCurPwd = GetCurrentPassWord()
-        Select Case sCurPwd
-            Case "ND21EXPERT"
+        Select Case PswdHash(sCurPwd)
+            Case PswdHashLevel1
                 Return 1
-            Case "SUPERNOVO"
+            Case PswdHashLevel2
                 Return 2
             Case Else
                 Return 0

@@ -13,7 +13,7 @@ Partial Public Class DialogDevice
     'Component overrides dipose to clean up the component list
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
-            Key.Close()
+            If Not Key Is Nothing Then Key.Close()
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If

@@ -45,18 +45,20 @@ Public Class DialogDevice
             N_NetAddr.Value = addr
 
         Catch ex As Exception
-            'Error Reading Registry Set to Default
-            net = 4
+            'Error Reading Registry Set to Default (COM1, the first item, as GetValue's default)
+            net = C_NBMap.E_Bus.ND_COM1
             addr = 0
 
             N_NetSystem.SelectedIndex = net
-            ' Italic text and read-only fields show that defaults are in use and the settings
-            ' cannot be changed.
+            ' Italic text and read-only, disabled fields show that defaults are in use and the
+            ' settings cannot be changed: the arrows of a read-only field still would.
             N_NetSystem.Font = New System.Drawing.Font(N_NetSystem.Font, System.Drawing.FontStyle.Italic)
             N_NetSystem.ReadOnly = True
+            N_NetSystem.Enabled = False
             N_NetAddr.Value = addr
             N_NetAddr.Font = New System.Drawing.Font(N_NetAddr.Font, System.Drawing.FontStyle.Italic)
             N_NetAddr.ReadOnly = True
+            N_NetAddr.Enabled = False
             map.logPrintf("DialogDevice:Cannot read Registry")
         End Try
 

@@ -4,7 +4,7 @@ Partial Public Class DialogIpKonfig
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
-            Key.Close()
+            If Not Key Is Nothing Then Key.Close()
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If

@@ -62,9 +62,8 @@ Partial Public Class DialogIpKonfig
         ' Cancel discards the edit and restores the last accepted address.
         TextBox1.Text = IpAdrAkt
 
-        If String.Compare(IpAdrAkt, LocalIp) = 0 Then
-            ChkBxLocal.Checked = True
-        End If
+        ' Local ticked only for the local address, as setmap does
+        ChkBxLocal.Checked = (String.Compare(IpAdrAkt, LocalIp) = 0)
 
         Me.DialogResult = DialogResult.Cancel
         Me.Hide()
@@ -119,9 +118,7 @@ Partial Public Class DialogIpKonfig
             TextBox1.Text = IpAdrAkt
             ' After a rejected address the map is opened again on the last accepted one.
             map.open(IpAdrAkt)
-            If String.Compare(IpAdrAkt, LocalIp) = 0 Then
-                ChkBxLocal.Checked = True
-            End If
+            ChkBxLocal.Checked = (String.Compare(IpAdrAkt, LocalIp) = 0)
         End If
     End Sub
 
@@ -132,10 +129,10 @@ Partial Public Class DialogIpKonfig
             Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
             ' Without a stored value the local address is used.
             IpAdrAkt = CStr(Key.GetValue("IpAdresse", LocalIp))
+            state = True
         Catch ex As Exception
             map.logPrintf("DialogIpVerbindung:Cannot read Registry")
         End Try
-        state = True
         TextBox1.Text = IpAdrAkt
         ChkBxLocal.Checked = (String.Compare(IpAdrAkt, LocalIp) = 0)
     End Sub

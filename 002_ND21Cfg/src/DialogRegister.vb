@@ -52,7 +52,7 @@ Public Class DialogRegister
         Catch ex As Exception
             FilterLevel = 0
         End Try
-        k1.Close()
+        If Not k1 Is Nothing Then k1.Close()
         ' A saved level 3 or 4 drops back to 0 when the current user level is too low for it.
         If (FilterLevel = 3) And (dictionary.GetCurrentUserLevel < 1) Then
             FilterLevel = 0
@@ -228,12 +228,15 @@ Public Class DialogRegister
             sKey.SetValue("RegFilter", FilterLevel)
         Catch ex As Exception
         End Try
-        sKey.Close()
+        If Not sKey Is Nothing Then sKey.Close()
         ShowList()
     End Sub
     Private Sub LB_Register_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LB_Register.SelectedIndexChanged
         If (LB_Register.SelectedItems.Count > 0) Then
             Selected_Index = LB_Register.SelectedIndex
+        Else
+            ' nothing selected (typed text that matches no entry): Selection gives the default
+            Selected_Index = -1
         End If
     End Sub
     Private Sub Suchen(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_Auswahl.TextChanged

@@ -11,7 +11,7 @@ Partial Class DialogZykluszeit
     'Form overrides dispose to clean up the component list.
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
-            Key.Close()
+            If Not Key Is Nothing Then Key.Close()
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If

@@ -61,9 +61,9 @@ Public Class DialogZykluszeit
         Try
             Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
             SetCycleTime(Key.GetValue("ZyklusZeit", 250))
+            m_bRegistryOpen = True
         Catch e As Exception
             map.logPrintf("DialogZykluszeit:Cannot read Registry")
         End Try
-        m_bRegistryOpen = True
     End Sub
 End Class

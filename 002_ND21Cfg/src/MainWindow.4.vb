@@ -746,7 +746,7 @@ Partial Public Class MainWindow
                 regKey.SetValue("Sprache", "en-US")
             Catch regExp
             End Try
-            regKey.Close()
+            If Not regKey Is Nothing Then regKey.Close()
 
             ' restart Program with screen "Language changed, restart program ?
             rm = New System.Resources.ResourceManager("ND21Cfg.MessageMBX", GetType(MainWindow).Assembly)
@@ -776,7 +776,7 @@ Partial Public Class MainWindow
                 regKey.SetValue("Sprache", "de-DE")
             Catch regExp
             End Try
-            regKey.Close()
+            If Not regKey Is Nothing Then regKey.Close()
 
             ' restart Program with screen "Language changed, restart program ?
             rm = New System.Resources.ResourceManager("ND21Cfg.MessageMBX", GetType(MainWindow).Assembly)

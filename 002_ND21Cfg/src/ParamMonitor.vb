@@ -104,7 +104,7 @@ Public Class ParamMonitor
             Catch e As Exception
                 Call Map.logPrintf("ParamMonitor: Unable to open Registrykey! ParamMonitor" + i.ToString)
             End Try
-            RegistryKey.Close()
+            If Not RegistryKey Is Nothing Then RegistryKey.Close()
         Next i
     End Sub
     Public Overrides Sub ParamActive()
@@ -130,7 +130,7 @@ Public Class ParamMonitor
                 Select Case Reg(ii).Type
                     Case C_Dictionary.E_DataType.BIT8, C_Dictionary.E_DataType.BIT16
                         LB_Typ(ii).Text = "bin"
-                    Case C_Dictionary.E_DataType.SIGNED8, C_Dictionary.E_DataType.SIGNED16, C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
+                    Case C_Dictionary.E_DataType.SIGNED8, C_Dictionary.E_DataType.SIGNED16, C_Dictionary.E_DataType.SIGNED32, C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
                         LB_Typ(ii).Text = "dez"
                     Case C_Dictionary.E_DataType.HEX8, C_Dictionary.E_DataType.HEX16, C_Dictionary.E_DataType.HEX32
                         LB_Typ(ii).Text = "hex"
@@ -206,7 +206,8 @@ Public Class ParamMonitor
                             Case C_Dictionary.E_DataType.DEGREE16 : s = Dic.Int2Degree(16, i)
                             Case C_Dictionary.E_DataType.SIGNED8 : s = Dic.Unsign2Sign(8, i).ToString
                             Case C_Dictionary.E_DataType.SIGNED16 : s = Dic.Unsign2Sign(16, i).ToString
-                            Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16 : s = i.ToString
+                            ' a long is read as the signed 32-bit value itself
+                            Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16, C_Dictionary.E_DataType.SIGNED32 : s = i.ToString
                         End Select
                     End If
                     If TB_Modify(ii) = False Then
@@ -264,7 +265,7 @@ Public Class ParamMonitor
             Select Case Reg(index).Type
                 Case C_Dictionary.E_DataType.BIT8, C_Dictionary.E_DataType.BIT16
                     LB_Typ(index).Text = "bin"
-                Case C_Dictionary.E_DataType.SIGNED8, C_Dictionary.E_DataType.SIGNED16, C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
+                Case C_Dictionary.E_DataType.SIGNED8, C_Dictionary.E_DataType.SIGNED16, C_Dictionary.E_DataType.SIGNED32, C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
                     LB_Typ(index).Text = "dez"
                 Case C_Dictionary.E_DataType.HEX8, C_Dictionary.E_DataType.HEX16, C_Dictionary.E_DataType.HEX32
                     LB_Typ(index).Text = "hex"
@@ -282,7 +283,7 @@ Public Class ParamMonitor
             End Select
             '
             Call Map.setObj(C_NBMap.E_MainIndex.LOCAL, index, Reg(index).Adress, Size)
-            RegistryKey.Close()
+            If Not RegistryKey Is Nothing Then RegistryKey.Close()
         End If
     End Sub
     Private Sub TB_Value_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
@@ -345,7 +346,7 @@ Public Class ParamMonitor
                 ' Unsign2Sign in ParamUpdate.
                 Case C_Dictionary.E_DataType.SIGNED8 : Value = Dic.Sign2Unsign(8, CInt(sValue))
                 Case C_Dictionary.E_DataType.SIGNED16 : Value = Dic.Sign2Unsign(16, CInt(sValue))
-                Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16 : Value = CInt(sValue)
+                Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16, C_Dictionary.E_DataType.SIGNED32 : Value = CInt(sValue)
             End Select
             Call Map.setData(C_NBMap.E_MainIndex.LOCAL, i, Value)
         Catch e As Exception

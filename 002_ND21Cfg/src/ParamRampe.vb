@@ -92,8 +92,8 @@ Public Class ParamRampe
             ' Nicht gültig?
             LB_Rampe_plus.Text = "--"
             LB_Rampe_minus.Text = "--"
-            GB_Ramps.Enabled = True
-            BN_Symetry.Enabled = True
+            GB_Ramps.Enabled = False
+            BN_Symetry.Enabled = False
         End If
 
         Return True

@@ -13,7 +13,7 @@ Partial Public Class ParamScope
         Catch E As Exception
             Map.logPrintf("ParamOzilloskop: Unable to open Registrykey! ")
         End Try
-        hkReg.Close()
+        If Not hkReg Is Nothing Then hkReg.Close()
 
         OpenWinScope()
     End Sub
@@ -86,7 +86,7 @@ Partial Public Class ParamScope
                 iTimeBase = (m_TimeFakt(iCnt).iTimerVal * 512) / 1000
                 Exit For
 
-            ElseIf iCnt = m_TimeFakt.Length - 1 Then
+            ElseIf iCnt = m_TimeFakt.Length - 2 Then
 
                 iTimeBase = m_TimeFakt(0).iTimeBase
 

@@ -245,7 +245,7 @@ Partial Public Class ParamScope
             Map.logPrintf("ParamOzilloskop: Unable to open Registrykey! ")
         End Try
 
-        objRegistryKey2.Close()
+        If Not objRegistryKey2 Is Nothing Then objRegistryKey2.Close()
 
     End Sub
 
@@ -386,6 +386,12 @@ Partial Public Class ParamScope
             NUD_TrigDelay.Value = objRegistryKey.GetValue("TrgDelay", 0)
             m_bScAutoTrigger = CBool(objRegistryKey.GetValue("AutoTrigger", "False"))
             m_bScHold = CBool(objRegistryKey.GetValue("Hold", "False"))
+            ' The boxes and the scope follow at once, not only at the next update, so that a
+            ' save before it keeps the loaded state.
+            CB_AutoTrigger.Checked = m_bScAutoTrigger
+            MyScope.AutoTrigger(m_bScAutoTrigger)
+            CB_Hold.Checked = m_bScHold
+            MyScope.Hold(m_bScHold)
             CB_IncDiv.SelectedItem = objRegistryKey.GetValue("IncPerDiv", "32")
 
             CB_16Bit.Checked = objRegistryKey.GetValue("16BitMode", "False")
@@ -405,7 +411,7 @@ Partial Public Class ParamScope
             Map.logPrintf("ParamOzilloskop: Unable to open Registrykey! ")
         End Try
 
-        objRegistryKey.Close()
+        If Not objRegistryKey Is Nothing Then objRegistryKey.Close()
 
     End Sub
 
@@ -436,7 +442,7 @@ Partial Public Class ParamScope
             Map.logPrintf("ParamOzilloskop: Unable to open Registrykey! ")
         End Try
 
-        objRegistryKey.Close()
+        If Not objRegistryKey Is Nothing Then objRegistryKey.Close()
 
     End Sub
 

@@ -60,6 +60,8 @@ Public Class ParamServerInfo
                     com = "COM not exist"
                 Case -5
                     com = "Non ND3x"
+                Case Else
+                    com = "???"
             End Select
             L_COMState.Text = com
         Else ' reset all

@@ -457,6 +457,12 @@ Public Class WinScope
             g.DrawString("T", MyFont, TextBrush(4), (m_Border - 5) + (dTriggerOffset * xPerDiv), ContentY - (2.0 * MyFont.GetHeight))
         End If
         g.Dispose()
+        For Each p As Pen In New Pen() {bPen1, Pen1Scala, Pen2Scala, Pen2Ch1, Pen2Ch2, Cursorpen}
+            p.Dispose()
+        Next
+        For i = 1 To 4
+            TextBrush(i).Dispose()
+        Next
 
     End Sub
     Private Sub CreatePoints(ByVal Value() As Integer, ByRef PointArray() As PointF, ByVal isSigned As Boolean)

@@ -27,6 +27,12 @@ Public Class DialogTests
         Assert.Equal(1, Setting("NetSystem"))
         dia.N_NetSystem.SelectedIndex = 0
         dia.N_NetAddr.Value = 0
+        ' a stored address the field cannot take: defaults, and the fields locked
+        Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg").SetValue("NetAddr", 200)
+        dia = New DialogDevice(m)
+        Assert.Equal("COM1", dia.getNetName)
+        Assert.False(dia.N_NetAddr.Enabled)
+        Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg").SetValue("NetAddr", 0)
         m.close()
     End Sub
 

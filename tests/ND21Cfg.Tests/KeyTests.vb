@@ -42,6 +42,12 @@ Public Class KeyTests
         Assert.Equal(2, dic.GetCurrentUserLevel())
         Assert.True(EnterPassword(dic, "guess"))
         Assert.Equal(0, dic.GetCurrentUserLevel())
+        ' the passwords do not stand in the program as text
+        Dim Latin1 As Text.Encoding = Text.Encoding.GetEncoding(28591)
+        Dim sExe As String = Latin1.GetString(IO.File.ReadAllBytes(Bus.Bin("ND21Cfg.exe")))
+        For Each sPswd As String In {"ND21EXPERT", "SUPERNOVO"}
+            Assert.DoesNotContain(Latin1.GetString(Text.Encoding.Unicode.GetBytes(sPswd)), sExe)
+        Next
     End Sub
 
     <Fact>

@@ -16,7 +16,7 @@ Public Class PageTests
 
     <Fact>
     Public Sub Info_RefreshReadsTheDriveDataFromTheEEPROM()
-        For Each b As Integer() In {New Integer() {1, &H12}, New Integer() {2, &H34}, New Integer() {3, &H56}, New Integer() {5, 10}, New Integer() {6, 0}, New Integer() {8, 0}, New Integer() {12, &H11}}
+        For Each b As Integer() In {New Integer() {1, &H12}, New Integer() {2, &H34}, New Integer() {3, &H56}, New Integer() {5, 10}, New Integer() {6, 0}, New Integer() {8, 0}, New Integer() {10, &H28}, New Integer() {11, &HF}, New Integer() {12, &H11}}
             Bus.WriteEeprom(m, b(0), b(1))
         Next
         Dim p As ParamInfo = Show(New ParamInfo(dic, m))
@@ -27,6 +27,8 @@ Public Class PageTests
         Assert.Equal("10 h", p.LB_BS_aktiv.Text)
         Assert.Equal("20 Aeff", p.LB_MaxCurrent.Text)
         Assert.Equal("15 Aeff", p.LB_NominalCurrent.Text)
+        ' the date word 280F has month 0
+        Assert.Equal("not valid", p.LB_EEPDate.Text)
     End Sub
 
     <Fact>
@@ -267,7 +269,9 @@ Public Class PageTests
         Assert.Equal("", p.TB_Note.Text)
         p.NUD_Setting.Value = 1
         Assert.Equal("n and m", p.TB_Note.Text)
+        Bus.Raise(p.CB_AutoTrigger, "OnClick")
         Bus.Raise(p.BN_Load, "OnClick")
+        Assert.True(p.CB_AutoTrigger.Checked)
         tim.Start()
         Bus.Pump(1500)
         tim.Stop()
