@@ -1,4 +1,3 @@
-Imports NBMap
 Imports System.Threading
 Imports Microsoft.Win32
 

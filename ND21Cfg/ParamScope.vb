@@ -1,5 +1,3 @@
-Imports MyMod
-
 Partial Public Class ParamScope
     Inherits C_ParamPage
 
