@@ -237,8 +237,8 @@ Public Class C_NBMap
         Dim BufferSize As Integer
         Dim SockOpt As Object
         Dim ClientIPAddress, LocalIPAddress As System.Net.IPAddress
-        Dim RequestBuffer() As Byte
-        Dim COM_Status() As Byte = New Byte(4 - 1) {}
+        Dim COM_Status() As Byte
+        Dim DummyID() As Byte = New Byte(4 - 1) {}
 
         '---<Connection to server>---
 
@@ -296,8 +296,6 @@ Public Class C_NBMap
 
         End Try
 
-        ClientIPAddress = System.Net.IPAddress.Parse(IPAddress)
-
         iEndPoint = New System.Net.IPEndPoint(ClientIPAddress, TCPPort)
 
         '---<Try on existing or new server>---
@@ -314,14 +312,14 @@ Public Class C_NBMap
 
             '--<Check if local host meets server location demand>--
 
-            Dim RecentHost As System.Net.IPHostEntry
-            Dim LocalHost As String
+            Dim LocalHostEntry As System.Net.IPHostEntry
+            Dim ServerLocation As String
 
             Try
 
-                RecentHost = System.Net.Dns.GetHostByName(System.Net.Dns.GetHostName())
+                LocalHostEntry = System.Net.Dns.GetHostByName(System.Net.Dns.GetHostName())
 
-                LocalIPAddress = RecentHost.AddressList(0)
+                LocalIPAddress = LocalHostEntry.AddressList(0)
 
             Catch exc As Exception
 
@@ -343,7 +341,7 @@ Public Class C_NBMap
 
                     SubKey = Registry.CurrentUser.OpenSubKey("Software\Evteza\NBServer", False)
 
-                    LocalHost = SubKey.GetValue("ServerLocation")
+                    ServerLocation = SubKey.GetValue("ServerLocation")
 
                 Catch exc As Exception
 
@@ -361,7 +359,7 @@ Public Class C_NBMap
 
                 Try
 
-                    Shell(LocalHost & " -STARTSERVER", AppWinStyle.NormalFocus)
+                    Shell(ServerLocation & " -STARTSERVER", AppWinStyle.NormalFocus)
 
                 Catch
 
@@ -455,11 +453,11 @@ Public Class C_NBMap
 
         For i = 0 To 3
 
-            COM_Status(i) = 0
+            DummyID(i) = 0
 
         Next i
 
-        iReceived = ClientSocket.Send(COM_Status, 4, System.Net.Sockets.SocketFlags.None)
+        iReceived = ClientSocket.Send(DummyID, 4, System.Net.Sockets.SocketFlags.None)
 
         '---<End synchronizing>---
 
@@ -517,7 +515,7 @@ Public Class C_NBMap
 
         'receive COM Status
 
-        ReDim RequestBuffer(4)
+        ReDim COM_Status(4)
 
         iReceivedSum = 0
 
@@ -525,7 +523,7 @@ Public Class C_NBMap
 
             Try
 
-                iReceived = ClientSocket.Receive(RequestBuffer, iReceivedSum, 4 - iReceivedSum, System.Net.Sockets.SocketFlags.None)
+                iReceived = ClientSocket.Receive(COM_Status, iReceivedSum, 4 - iReceivedSum, System.Net.Sockets.SocketFlags.None)
 
             Catch excp As System.Net.Sockets.SocketException
 
@@ -918,7 +916,7 @@ Public Class C_NBMap
 
         Static iReceivedSum As Integer
 
-        Dim tlgType, iHeadSize, iReceived As Integer
+        Dim tlgType, iTailSize, iReceived As Integer
 
         Try
 
@@ -969,21 +967,21 @@ Public Class C_NBMap
             Else
                 tlgType = Stream2Int(HeadInBuffer, 8, 4)
                 If tlgType = 0 Then
-                    iHeadSize = Stream2Int(HeadInBuffer, 17, 4)
-                    If iHeadSize < 0 Or iHeadSize > expectedTailSize() Then
+                    iTailSize = Stream2Int(HeadInBuffer, 17, 4)
+                    If iTailSize < 0 Or iTailSize > expectedTailSize() Then
 
-                        logPrintf("C_NBMap: Error Code: " & -5001 & ": Received 'Head'-Telegramme with invalid tail size " & iHeadSize)
+                        logPrintf("C_NBMap: Error Code: " & -5001 & ": Received 'Head'-Telegramme with invalid tail size " & iTailSize)
 
                         close()
 
                         Exit Sub
 
                     End If
-                    ReDim TailData(iHeadSize - 1)
+                    ReDim TailData(iTailSize - 1)
 
                     Try
 
-                        ClientSocket.BeginReceive(TailData, 0, iHeadSize, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveTail), 0)
+                        ClientSocket.BeginReceive(TailData, 0, iTailSize, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveTail), 0)
 
                     Catch
 
@@ -1067,10 +1065,10 @@ Public Class C_NBMap
 
     Private Sub ExtractTele()
 
-        Dim SendID, ReadWriteMode, RequestID, FlagPosition, si, mi As Integer
+        Dim SendID, ReadWriteMode, ReplyObjAddr, ReplyData, si, mi As Integer
         Dim ObjSize As Integer
 
-        Dim m_bSlotAccessGranted As Boolean = False
+        Dim bSlotAccessGranted As Boolean = False
 
 
         SendID = Stream2Int(HeadInBuffer, 4, 4)
@@ -1099,7 +1097,7 @@ Public Class C_NBMap
 
             table(mi).slot(si).Access.WaitOne()
 
-            m_bSlotAccessGranted = True
+            bSlotAccessGranted = True
 
             table(mi).slot(si).readDone = False
 
@@ -1107,9 +1105,9 @@ Public Class C_NBMap
 
             ReadWriteMode = Stream2Int(HeadInBuffer, 8, 4)
 
-            RequestID = Stream2Int(HeadInBuffer, 15, 2)
+            ReplyObjAddr = Stream2Int(HeadInBuffer, 15, 2)
 
-            FlagPosition = Stream2Int(HeadInBuffer, 17, 4)
+            ReplyData = Stream2Int(HeadInBuffer, 17, 4)
 
             If Stream2Int(HeadInBuffer, 21, 4) <> MakeChecksum(HeadInBuffer, 21) Then
 
@@ -1132,7 +1130,7 @@ Public Class C_NBMap
 
                         If table(mi).slot(si).readObsolete = False Then
 
-                            table(mi).slot(si).readData = FlagPosition
+                            table(mi).slot(si).readData = ReplyData
 
                         Else
 
@@ -1162,7 +1160,7 @@ Public Class C_NBMap
 
                         If table(mi).slot(si).readObsolete = False Then
 
-                            table(mi).slot(si).readData = FlagPosition
+                            table(mi).slot(si).readData = ReplyData
 
                         Else
 
@@ -1176,7 +1174,7 @@ Public Class C_NBMap
 
                         If table(mi).slot(si).readObsolete = False Then
 
-                            table(mi).slot(si).readData = FlagPosition
+                            table(mi).slot(si).readData = ReplyData
 
                         Else
 
@@ -1198,7 +1196,7 @@ Public Class C_NBMap
 
                         If table(mi).slot(si).readObsolete = False Then
 
-                            table(mi).slot(si).readData = FlagPosition
+                            table(mi).slot(si).readData = ReplyData
 
                         Else
 
@@ -1248,7 +1246,7 @@ Public Class C_NBMap
 
                 If table(mi).slot(si).writeDone <> True Then
 
-                    If table(mi).slot(si).ObjAddr <> RequestID Or table(mi).slot(si).ObjSize <> ObjSize Then
+                    If table(mi).slot(si).ObjAddr <> ReplyObjAddr Or table(mi).slot(si).ObjSize <> ObjSize Then
 
                         ErrCount(mi) += 1
 
@@ -1273,11 +1271,11 @@ Public Class C_NBMap
 
         End If
 
-        If m_bSlotAccessGranted = True Then
+        If bSlotAccessGranted = True Then
 
             table(mi).slot(si).Access.ReleaseMutex()
 
-            m_bSlotAccessGranted = False
+            bSlotAccessGranted = False
 
         End If
 
@@ -1515,21 +1513,21 @@ Public Class C_NBMap
 
     End Function
 
-    Public Function checkValidAddr(ByVal m_iAddresse As Integer, _
-                                          ByVal m_eObjSize As E_ObjSize, _
-                                          ByVal m_bWr As Boolean) As Boolean
+    Public Function checkValidAddr(ByVal iAddresse As Integer, _
+                                          ByVal eObjSize As E_ObjSize, _
+                                          ByVal bWr As Boolean) As Boolean
 
-        If m_bWr = True Then
+        If bWr = True Then
 
-            Select Case m_eObjSize
+            Select Case eObjSize
 
                 Case E_ObjSize.ND_BYTE, E_ObjSize.ND_WORD, E_ObjSize.ND_LONG
 
-                    If (m_iAddresse >= &HC000 And m_iAddresse <= &HFFFF) Then
+                    If (iAddresse >= C_Dictionary.E_MemoryLimits.WR_LW And iAddresse <= C_Dictionary.E_MemoryLimits.WR_HI) Then
 
                         Return True
 
-                    ElseIf m_eObjSize = E_ObjSize.ND_BYTE And (0 <= m_iAddresse And m_iAddresse < &H14) Then
+                    ElseIf eObjSize = E_ObjSize.ND_BYTE And (0 <= iAddresse And iAddresse < &H14) Then
 
                         Return True
 
@@ -1541,7 +1539,7 @@ Public Class C_NBMap
 
                 Case E_ObjSize.ND_FLAG
 
-                    If (m_iAddresse >= &HFF00 And m_iAddresse <= &HFFFF) Then
+                    If (iAddresse >= C_Dictionary.E_MemoryLimits.LOGIC_LW And iAddresse <= C_Dictionary.E_MemoryLimits.LOGIC_HI) Then
 
 
                         Return True
@@ -1553,7 +1551,7 @@ Public Class C_NBMap
 
                 Case E_ObjSize.ND_XWORD
 
-                    If (m_iAddresse >= &H0 And m_iAddresse <= &HFFFF) Then
+                    If (iAddresse >= C_Dictionary.E_MemoryLimits.WRF_XLW And iAddresse <= C_Dictionary.E_MemoryLimits.WRS_XHI) Then
 
 
                         Return True
@@ -1570,7 +1568,7 @@ Public Class C_NBMap
 
         Else
 
-            Select Case m_eObjSize
+            Select Case eObjSize
 
                 Case 0 ' slot not set up: nothing to read
 
@@ -1578,10 +1576,10 @@ Public Class C_NBMap
 
                 Case E_ObjSize.ND_BYTE, E_ObjSize.ND_WORD, E_ObjSize.ND_LONG, E_ObjSize.ND_FLAG
 
-                    If ((m_iAddresse >= &H100 And m_iAddresse <= &H1FF) Or _
-                       (m_iAddresse >= &HC000 And m_iAddresse <= &HFFFF)) And Not (m_iAddresse = &H42) Then
+                    If ((iAddresse >= C_Dictionary.E_MemoryLimits.RD_1LW And iAddresse <= C_Dictionary.E_MemoryLimits.RD_1HI) Or _
+                       (iAddresse >= C_Dictionary.E_MemoryLimits.RD_2LW And iAddresse <= C_Dictionary.E_MemoryLimits.RD_2HI)) And Not (iAddresse = &H42) Then
 
-                        If m_eObjSize = E_ObjSize.ND_LONG And m_iAddresse < &HC000 Then
+                        If eObjSize = E_ObjSize.ND_LONG And iAddresse < C_Dictionary.E_MemoryLimits.RD_2LW Then
 
                             Return False
 
@@ -1589,7 +1587,7 @@ Public Class C_NBMap
 
                         Return True
 
-                    ElseIf m_eObjSize = E_ObjSize.ND_BYTE And (0 <= m_iAddresse And m_iAddresse < &H14) Then
+                    ElseIf eObjSize = E_ObjSize.ND_BYTE And (0 <= iAddresse And iAddresse < &H14) Then
 
                         Return True
 
@@ -1601,7 +1599,7 @@ Public Class C_NBMap
 
                 Case E_ObjSize.ND_XWORD
 
-                    If (m_iAddresse >= &H0 And m_iAddresse <= &HFFFF) Then
+                    If (iAddresse >= C_Dictionary.E_MemoryLimits.RD_XLW And iAddresse <= C_Dictionary.E_MemoryLimits.RD_XHI) Then
 
 
                         Return True
