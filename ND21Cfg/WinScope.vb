@@ -152,9 +152,9 @@ Public Class WinScope
         End Select
 
         If Not m_b16BitMode Then
-            DataAqcuisition8(SCOPE_DATA, ch1_Unsigned, ch2_Unsigned, Ch1_Signed, ch2_Signed)
+            DataAcquisition8(SCOPE_DATA, ch1_Unsigned, ch2_Unsigned, Ch1_Signed, ch2_Signed)
         Else
-            DataAqcuisition16(SCOPE_DATA, ch1_Unsigned, ch2_Unsigned, Ch1_Signed)
+            DataAcquisition16(SCOPE_DATA, ch1_Unsigned, ch2_Unsigned, Ch1_Signed)
         End If
 
         ArrangeCircular(ch1_Unsigned, ch2_Unsigned, iScopepnt)
@@ -167,37 +167,37 @@ Public Class WinScope
     ''' index i takes input index (i + start) mod 128, and each channel has its own start.
     ''' </summary>
     Private Sub ArrangeCircular(ByRef iCh1() As Integer, ByRef iCh2() As Integer, ByVal iScopePnt As Integer)
-        Dim i, iStartCh1, iStartCh2 As Integer
-        Dim iDummyData1(127), iDummyData2(127), iEndCh2 As Integer
+        Dim i, iStartCh1, iSrc As Integer
+        Dim iDummyData1(127), iDummyData2(127), iStartCh2 As Integer
 
         ' For an even pointer, channel 2 starts one sample before channel 1; for an odd pointer
         ' both start at the same index. Example: 10 gives Ch1 start 6 and Ch2 start 5; 11 gives 6
         ' and 6.
         If iScopePnt Mod 2 = 0 Then 'Even
             iStartCh1 = iScopePnt / 2 + 1
-            iEndCh2 = iScopePnt / 2
+            iStartCh2 = iScopePnt / 2
         Else
             iStartCh1 = iScopePnt \ 2 + 1
-            iEndCh2 = iStartCh1
+            iStartCh2 = iStartCh1
         End If
         ' Brings both start indices into 0..127, so pointers of 256 and above also wrap.
         Do While iStartCh1 >= 128
             iStartCh1 -= 128
         Loop
-        Do While iEndCh2 >= 128
-            iEndCh2 -= 128
+        Do While iStartCh2 >= 128
+            iStartCh2 -= 128
         Loop
 
 
         ' Reading into separate arrays is needed because an in-place shift would overwrite samples
         ' not yet read.
         For i = 0 To 127
-            iStartCh2 = i + iStartCh1
-            If iStartCh2 > 127 Then iStartCh2 -= 128
-            iDummyData1(i) = iCh1(iStartCh2)
-            iStartCh2 = i + iEndCh2
-            If iStartCh2 > 127 Then iStartCh2 -= 128
-            iDummyData2(i) = iCh2(iStartCh2)
+            iSrc = i + iStartCh1
+            If iSrc > 127 Then iSrc -= 128
+            iDummyData1(i) = iCh1(iSrc)
+            iSrc = i + iStartCh2
+            If iSrc > 127 Then iSrc -= 128
+            iDummyData2(i) = iCh2(iSrc)
         Next
 
         For i = 0 To 127
@@ -240,7 +240,6 @@ Public Class WinScope
     Private Flag As Integer
 
     Private Sub DrawBitMap(ByVal Ch1_Type As C_Dictionary.E_DataType, ByVal Ch2_Type As C_Dictionary.E_DataType)
-        Dim bGrid As Boolean = True
         Dim bPen1 As Pen
         Dim Cursorpen As Pen
         Dim Pen1Scala, Pen2Scala As Pen
@@ -250,45 +249,45 @@ Public Class WinScope
         Dim i As Integer
         Dim g As Graphics
         Dim sMode As String
-        Dim Ch1_Signed As Boolean = False
-        Dim ch2_Signed As Boolean = False
-        Dim bOptions As Boolean = False
-        Dim bSignalOffset As Single
+        Dim bCh1Analog As Boolean = False
+        Dim bCh2Analog As Boolean = False
+        Dim bAnyAnalog As Boolean = False
+        Dim LaneBaseLine As Single
         Dim bCh1Signed As Boolean = True
         Dim bCh2Signed As Boolean = True
         Dim iScopeOffset As Integer = 0
         Dim dTriggerOffset As Double = 0
 
-        ' Ch1_Signed selects an analog trace, and False draws eight bit lanes instead. bCh1Signed
+        ' bCh1Analog selects an analog trace, and False draws eight bit lanes instead. bCh1Signed
         ' puts the zero line at mid-grid instead of the bottom. A type in neither list keeps
-        ' Ch1_Signed False and is drawn as bit lanes.
+        ' bCh1Analog False and is drawn as bit lanes.
         Select Case Ch1_Type
             Case C_Dictionary.E_DataType.SIGNED8, C_Dictionary.E_DataType.SIGNED16, C_Dictionary.E_DataType.SIGNED32
-                Ch1_Signed = True
+                bCh1Analog = True
                 bCh1Signed = True
             Case C_Dictionary.E_DataType.HEX8, C_Dictionary.E_DataType.HEX16, C_Dictionary.E_DataType.HEX32, C_Dictionary.E_DataType.UNSIGNED8, _
             C_Dictionary.E_DataType.UNSIGNED16, C_Dictionary.E_DataType.DEGREE8, C_Dictionary.E_DataType.DEGREE12, C_Dictionary.E_DataType.DEGREE16
-                Ch1_Signed = True
+                bCh1Analog = True
                 bCh1Signed = False
             Case C_Dictionary.E_DataType.BIT8, C_Dictionary.E_DataType.BIT16
-                Ch1_Signed = False
+                bCh1Analog = False
                 bCh1Signed = False
         End Select
 
         Select Case Ch2_Type
             Case C_Dictionary.E_DataType.SIGNED8, C_Dictionary.E_DataType.SIGNED16, C_Dictionary.E_DataType.SIGNED32
-                ch2_Signed = True
+                bCh2Analog = True
                 bCh2Signed = True
             Case C_Dictionary.E_DataType.HEX8, C_Dictionary.E_DataType.HEX16, C_Dictionary.E_DataType.HEX32, C_Dictionary.E_DataType.UNSIGNED8, _
             C_Dictionary.E_DataType.UNSIGNED16, C_Dictionary.E_DataType.DEGREE8, C_Dictionary.E_DataType.DEGREE12, C_Dictionary.E_DataType.DEGREE16
-                ch2_Signed = True
+                bCh2Analog = True
                 bCh2Signed = False
             Case C_Dictionary.E_DataType.BIT8, C_Dictionary.E_DataType.BIT16
-                ch2_Signed = False
+                bCh2Analog = False
                 bCh2Signed = False
         End Select
 
-        bOptions = Ch1_Signed Or ch2_Signed
+        bAnyAnalog = bCh1Analog Or bCh2Analog
 
         'Init Pens And Brushes
         bPen1 = New Pen(Color.White, 2.0)
@@ -338,7 +337,7 @@ Public Class WinScope
             g.DrawLines(Pen1Scala, TickPnts)
         Next i
 
-        If Ch1_Signed Then
+        If bCh1Analog Then
             If bCh1Signed Then
                 TickPnts(0) = New PointF(m_Border, ((ScopeBottomLine + LengthAxesY)) - (4 * yPerDiv))
                 TickPnts(1) = New PointF(m_Border + LengthAxesX, (ScopeBottomLine + LengthAxesY) - (4 * yPerDiv))
@@ -366,7 +365,7 @@ Public Class WinScope
             End If
         End If
 
-        If ch2_Signed Then
+        If bCh2Analog Then
             If bCh2Signed Then
                 TickPnts(0) = New PointF(m_Border, ((ScopeBottomLine + LengthAxesY)) - (4 * yPerDiv))
                 TickPnts(1) = New PointF(m_Border + LengthAxesX, (ScopeBottomLine + LengthAxesY) - (4 * yPerDiv))
@@ -390,7 +389,7 @@ Public Class WinScope
             End If
         End If
 
-        If bOptions Then
+        If bAnyAnalog Then
 
             TickPnts(0) = New PointF(m_Border, ScopeBottomLine + LengthAxesY)
             TickPnts(1) = New PointF(m_Border, ScopeBottomLine)
@@ -401,34 +400,33 @@ Public Class WinScope
         End If
 
         'Draw Signals
-        If Ch1_Signed Then
+        If bCh1Analog Then
             CreatePoints(m_Channel1Data, SignalPoints, bCh1Signed)
             g.DrawLines(Pen2Ch1, SignalPoints)
         Else
             ' Only bits 0 to 7 are drawn, BIT16 included.
             For i = 0 To 7
-                bSignalOffset = CreatePntAnalyser(m_Channel1Data, SignalPointsAnalyser, True, i)
+                LaneBaseLine = CreatePntAnalyser(m_Channel1Data, SignalPointsAnalyser, True, i)
                 g.DrawLines(Pen2Ch1, SignalPointsAnalyser)
-                g.DrawString(i.ToString, MyFont, TextBrush(1), SignalPointsAnalyser(255).X + 2, bSignalOffset - MyFont.GetHeight)
+                g.DrawString(i.ToString, MyFont, TextBrush(1), SignalPointsAnalyser(255).X + 2, LaneBaseLine - MyFont.GetHeight)
             Next
         End If
 
-        If ch2_Signed Then
+        If bCh2Analog Then
             CreatePoints(m_Channel2Data, SignalPoints, bCh2Signed)
             g.DrawLines(Pen2Ch2, SignalPoints)
         Else
             For i = 0 To 7
-                bSignalOffset = CreatePntAnalyser(m_Channel2Data, SignalPointsAnalyser, False, i)
+                LaneBaseLine = CreatePntAnalyser(m_Channel2Data, SignalPointsAnalyser, False, i)
                 g.DrawLines(Pen2Ch2, SignalPointsAnalyser)
-                g.DrawString(i.ToString, MyFont, TextBrush(2), SignalPointsAnalyser(255).X + 2, bSignalOffset - MyFont.GetHeight)
+                g.DrawString(i.ToString, MyFont, TextBrush(2), SignalPointsAnalyser(255).X + 2, LaneBaseLine - MyFont.GetHeight)
             Next
         End If
 
         g.DrawString("Ch 1 :" & m_sSignal1Name, MyFont, TextBrush(1), 5, MyFont.GetHeight)
         g.DrawString("Ch 2 :" & m_sSignal2Name, MyFont, TextBrush(2), 5, 2 * MyFont.GetHeight + 3)
 
-        ' bGrid is always True here, so this only tests m_bAutoState.
-        If m_bAutoState = bGrid Then
+        If m_bAutoState Then
             g.DrawString("AUTO TRIGGER", MyFont, TextBrush(3), ContentX - (12 * Me.Font.Size), (ContentY - (1.5 * Me.Font.GetHeight)))
         End If
 
@@ -471,9 +469,6 @@ Public Class WinScope
         Dim Xpnt, YPnt As Single
 
         ScopeBottomLine = m_Border + m_LegendHeight
-
-        If (Value.Length <> 128) Or (PointArray.Length <> 128) Then
-        End If
 
         For j = 0 To 127
 
@@ -518,11 +513,6 @@ Public Class WinScope
 
         ScopeBottomLine = m_Border + m_LegendHeight
         MyFont = LB_Hold.Font
-
-        If (Value.Length <> 128) Or (PointArray.Length <> 256) Then
-        End If
-        If BitNr > 7 Or BitNr < 0 Then
-        End If
 
         For k = 0 To 127
 
@@ -593,7 +583,7 @@ Public Class WinScope
     ''' interleaved as Ch1, Ch2, Ch1, Ch2. Example: digits 0A14F0FF give Ch1 samples 0x0A, 0xF0 and
     ''' Ch2 samples 0x14, 0xFF before any sign conversion. 64 words yield 128 samples per channel.
     ''' </summary>
-    Private Sub DataAqcuisition8(ByVal TotalData() As Integer, ByRef Signal1() As Integer, ByRef Signal2() As Integer, ByVal Ch1Signed As Boolean, ByVal Ch2Signed As Boolean)
+    Private Sub DataAcquisition8(ByVal TotalData() As Integer, ByRef Signal1() As Integer, ByRef Signal2() As Integer, ByVal Ch1Signed As Boolean, ByVal Ch2Signed As Boolean)
         Dim i As Integer
         Dim iValue As Integer
         Dim sHex As String
@@ -625,7 +615,7 @@ Public Class WinScope
     ''' Each word holds two 16-bit samples. Both channels receive the same values, and only the Ch1
     ''' sign flag is applied, so the Ch2 type does not change the data in this mode.
     ''' </summary>
-    Private Sub DataAqcuisition16(ByVal TotalData() As Integer, ByRef Signal1() As Integer, ByRef Signal2() As Integer, ByVal Ch1Signed As Boolean)
+    Private Sub DataAcquisition16(ByVal TotalData() As Integer, ByRef Signal1() As Integer, ByRef Signal2() As Integer, ByVal Ch1Signed As Boolean)
         Dim i As Integer
         Dim iValue As Integer
         Dim sHex As String
