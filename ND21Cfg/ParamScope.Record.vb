@@ -93,13 +93,8 @@ Partial Public Class ParamScope
             End If
         Next
 
-        Dim regDef As Integer
-
-        regDef = Dic.RegisterByName(CB_Kanal1.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type
-        eKanalTyp1 = CType(regDef, C_Dictionary.E_DataType)
-
-        regDef = Dic.RegisterByName(CB_Kanal2.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type
-        eKanalTyp2 = CType(regDef, C_Dictionary.E_DataType)
+        eKanalTyp1 = Dic.RegisterByName(CB_Kanal1.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type
+        eKanalTyp2 = Dic.RegisterByName(CB_Kanal2.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type
 
         dataSourceString &= "Evteza GmbH (c)" & CR
         ' Date and time are taken when the data is copied, not when it was recorded.
@@ -197,9 +192,9 @@ Partial Public Class ParamScope
         Const ACTIVE As Boolean = True
 
         ' Daten im MainTimer aktualisieren
-        If ScopeUpdate = E_SC_UPATE.PARAM_UPDATE And Map.isValid(C_NBMap.E_MainIndex.SCOPE) = ACTIVE Then
+        If ScopeUpdate = E_SC_UPDATE.PARAM_UPDATE And Map.isValid(C_NBMap.E_MainIndex.SCOPE) = ACTIVE Then
             ParamUpdateScope()
-        ElseIf ScopeUpdate = E_SC_UPATE.PIC_UPDATE And Map.isValid(C_NBMap.E_MainIndex.SCOPE_DATA) = ACTIVE Then
+        ElseIf ScopeUpdate = E_SC_UPDATE.PIC_UPDATE And Map.isValid(C_NBMap.E_MainIndex.SCOPE_DATA) = ACTIVE Then
             ReadScopeData()
         End If
 
@@ -239,27 +234,27 @@ Partial Public Class ParamScope
                 If m_iScope_Status And &H80 Then
                     ScopeState = E_SC_STATE.REC_STOP
                     ScopeSend = E_SEND_CMD.FIFO_VAR
-                    ScopeUpdate = E_SC_UPATE.PIC_UPDATE
+                    ScopeUpdate = E_SC_UPDATE.PIC_UPDATE
                 Else
                     ScopeState = E_SC_STATE.REC_RUN
                     ScopeSend = E_SEND_CMD.PARAM_VAR
-                    ScopeUpdate = E_SC_UPATE.PARAM_UPDATE
+                    ScopeUpdate = E_SC_UPDATE.PARAM_UPDATE
                 End If
 
             Case E_SC_STATE.REC_RUN
                 If m_iScope_Status And &H80 Then
                     ScopeState = E_SC_STATE.REC_STOP
                     ScopeSend = E_SEND_CMD.FIFO_VAR
-                    ScopeUpdate = E_SC_UPATE.PIC_UPDATE
+                    ScopeUpdate = E_SC_UPDATE.PIC_UPDATE
                 Else
                     ScopeSend = E_SEND_CMD.PARAM_VAR
-                    ScopeUpdate = E_SC_UPATE.PARAM_UPDATE
+                    ScopeUpdate = E_SC_UPDATE.PARAM_UPDATE
                     MyScope.ResetTriggerMark()
                 End If
 
             Case E_SC_STATE.REC_STOP, E_SC_STATE.HOLD, E_SC_STATE.Interrupted
                 ScopeSend = E_SEND_CMD.PARAM_VAR
-                ScopeUpdate = E_SC_UPATE.PARAM_UPDATE
+                ScopeUpdate = E_SC_UPDATE.PARAM_UPDATE
                 ' HOLD is not REC_STOP, so the restart block below is skipped and the last curve
                 ' stays shown.
                 If m_bScHold Then
@@ -352,7 +347,7 @@ Partial Public Class ParamScope
         MyScope.Hold(CB_Hold.Checked)
 
         ' initialize REC_RUN after REC_STOP
-        If ScopeState = E_SC_STATE.REC_STOP And ScopeUpdate = E_SC_UPATE.PARAM_UPDATE And ScopeSend = E_SEND_CMD.PARAM_VAR And MyScope.Visible = ACTIVE Then
+        If ScopeState = E_SC_STATE.REC_STOP And ScopeUpdate = E_SC_UPDATE.PARAM_UPDATE And ScopeSend = E_SEND_CMD.PARAM_VAR And MyScope.Visible = ACTIVE Then
             ScopeState = E_SC_STATE.INIT
             SetChannel(CB_Kanal1, 4, CB_Lupe1)
             SetChannel(CB_Kanal2, 5, CB_Lupe2)
@@ -397,7 +392,7 @@ Partial Public Class ParamScope
                 Map.setData(C_NBMap.E_MainIndex.SCOPE, 3, m_iScope_Status)
             End If
 
-        ElseIf ScopeState = E_SC_STATE.Interrupted And ScopeUpdate = E_SC_UPATE.PARAM_UPDATE And ScopeSend = E_SEND_CMD.PARAM_VAR And MyScope.Visible = ACTIVE Then
+        ElseIf ScopeState = E_SC_STATE.Interrupted And ScopeUpdate = E_SC_UPDATE.PARAM_UPDATE And ScopeSend = E_SEND_CMD.PARAM_VAR And MyScope.Visible = ACTIVE Then
             ScopeState = E_SC_STATE.REC_STOP
             ' Setting bit 7 stops the running record; the next poll then takes the REC_STOP
             ' restart path with the new settings.

@@ -35,7 +35,7 @@ Partial Public Class ParamScope
         Interrupted
     End Enum
 
-    Private Enum E_SC_UPATE
+    Private Enum E_SC_UPDATE
         PARAM_UPDATE = 0
         PIC_UPDATE = 1
     End Enum
@@ -168,28 +168,28 @@ Partial Public Class ParamScope
                 ' If any conversion fails, nothing is written, but focus is still moved off and
                 ' editing still ends below.
                 Try
-                    Dim dFoo As Integer
+                    Dim iLevel As Integer
                     Select Case Dic.RegisterByName(CB_Trigger.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type
                         Case C_Dictionary.E_DataType.HEX8, C_Dictionary.E_DataType.HEX16, C_Dictionary.E_DataType.HEX32
-                            dFoo = Dic.Hex2Int(8, TB_TriggerLevel.Text, 2)
+                            iLevel = Dic.Hex2Int(8, TB_TriggerLevel.Text, 2)
                         Case C_Dictionary.E_DataType.BIT8, C_Dictionary.E_DataType.BIT16
-                            dFoo = Dic.Bin2Int(8, TB_TriggerLevel.Text)
+                            iLevel = Dic.Bin2Int(8, TB_TriggerLevel.Text)
                         Case C_Dictionary.E_DataType.DEGREE8, C_Dictionary.E_DataType.DEGREE16
-                            dFoo = Dic.Degree2Int(8, TB_TriggerLevel.Text)
+                            iLevel = Dic.Degree2Int(8, TB_TriggerLevel.Text)
                         Case C_Dictionary.E_DataType.DEGREE12
-                            dFoo = Dic.Degree2Int(8, TB_TriggerLevel.Text)
+                            iLevel = Dic.Degree2Int(8, TB_TriggerLevel.Text)
                             ' Integer "/" yields a Double, and assigning it back to an Integer
                             ' rounds half to even, so 40 / 16 = 2.5 becomes 2.
-                            dFoo = dFoo / 16
+                            iLevel = iLevel / 16
                         Case C_Dictionary.E_DataType.SIGNED8, C_Dictionary.E_DataType.SIGNED16, C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
                             ' Implicit string-to-Integer conversion; text that is not a number
                             ' throws, and the catch below leaves register 8 unchanged.
-                            dFoo = TB_TriggerLevel.Text
+                            iLevel = TB_TriggerLevel.Text
                     End Select
                     ' Only the low byte is sent, and flipping bit 7 turns a two's-complement byte
                     ' into offset form: 5 becomes &H85, and -1 becomes &HFF and then &H7F.
-                    dFoo = &HFF And dFoo
-                    Map.setData(C_NBMap.E_MainIndex.SCOPE, 8, &H80 Xor dFoo)
+                    iLevel = &HFF And iLevel
+                    Map.setData(C_NBMap.E_MainIndex.SCOPE, 8, &H80 Xor iLevel)
 
                 Catch ex As Exception
 
@@ -254,7 +254,7 @@ Partial Public Class ParamScope
         If PageActiveFlag = False Then Return
 
         Dim iPos, index, iStart As Integer
-        Dim sFoo As String
+        Dim sItem As String
         Dim sReg As String
 
         ' The text is kept before the list is pruned.
@@ -267,12 +267,12 @@ Partial Public Class ParamScope
         While iPos >= iStart
             ' Entries up to and including "..." are never checked; without "...", IndexOf gives
             ' -1, so every entry is checked from index 0.
-            sFoo = CB_Kanal1.Items.Item(index + iStart)
-            sReg = Dic.RegisterByName(sFoo, C_Dictionary.E_AccessLevel.REG_PRIVATE).Name
+            sItem = CB_Kanal1.Items.Item(index + iStart)
+            sReg = Dic.RegisterByName(sItem, C_Dictionary.E_AccessLevel.REG_PRIVATE).Name
             If sReg = "---" Then ' Wenn Retrun von Func, wenn Register nicht vorhanden
                 ' After a removal the scan restarts at the first entry after "...", because the
                 ' item positions have shifted.
-                CB_Kanal1.Items.Remove(sFoo)
+                CB_Kanal1.Items.Remove(sItem)
                 iPos = CB_Kanal1.Items.Count - 1
                 iStart = CB_Kanal1.Items.IndexOf("...") + 1
                 index = 0
@@ -290,7 +290,7 @@ Partial Public Class ParamScope
         If PageActiveFlag = False Then Return
 
         Dim iPos, index, iStart As Integer
-        Dim sFoo As String
+        Dim sItem As String
         Dim sReg As String
 
         m_sOldSelection = CB_Kanal2.Text
@@ -299,10 +299,10 @@ Partial Public Class ParamScope
         iStart = CB_Kanal2.Items.IndexOf("...") + 1
         index = 0
         While iPos >= iStart
-            sFoo = CB_Kanal2.Items.Item(index + iStart)
-            sReg = Dic.RegisterByName(sFoo, C_Dictionary.E_AccessLevel.REG_PRIVATE).Name
+            sItem = CB_Kanal2.Items.Item(index + iStart)
+            sReg = Dic.RegisterByName(sItem, C_Dictionary.E_AccessLevel.REG_PRIVATE).Name
             If sReg = "---" Then ' Wenn Retrun von Func, wenn Register nicht vorhanden
-                CB_Kanal2.Items.Remove(sFoo)
+                CB_Kanal2.Items.Remove(sItem)
                 iPos = CB_Kanal2.Items.Count - 1
                 iStart = CB_Kanal2.Items.IndexOf("...") + 1
                 index = 0
@@ -320,7 +320,7 @@ Partial Public Class ParamScope
         If PageActiveFlag = False Then Return
 
         Dim iPos, index, iStart As Integer
-        Dim sFoo As String
+        Dim sItem As String
         Dim sReg As String
 
         m_sOldSelection = CB_Trigger.Text
@@ -330,10 +330,10 @@ Partial Public Class ParamScope
         index = 0
 
         While iPos >= iStart
-            sFoo = CB_Trigger.Items.Item(index + iStart)
-            sReg = Dic.RegisterByName(sFoo, C_Dictionary.E_AccessLevel.REG_PRIVATE).Name
+            sItem = CB_Trigger.Items.Item(index + iStart)
+            sReg = Dic.RegisterByName(sItem, C_Dictionary.E_AccessLevel.REG_PRIVATE).Name
             If sReg = "---" Then ' Wenn Retrun von Func, wenn Register nicht vorhanden
-                CB_Trigger.Items.Remove(sFoo)
+                CB_Trigger.Items.Remove(sItem)
                 iPos = CB_Trigger.Items.Count - 1
                 iStart = CB_Trigger.Items.IndexOf("...") + 1
                 index = 0
@@ -448,25 +448,25 @@ Partial Public Class ParamScope
 
 
     Private Sub ReadScopeData()
-        Dim iFoo As Integer
+        Dim iIndex As Integer
         ' SCOPE_DATA(1..64) takes map entries 2..65; element 0 is unused, and the array needs an
         ' upper bound of at least 64.
-        For iFoo = 1 To 64
-            SCOPE_DATA(iFoo) = Map.getData(C_NBMap.E_MainIndex.SCOPE_DATA, iFoo + 1)
+        For iIndex = 1 To 64
+            SCOPE_DATA(iIndex) = Map.getData(C_NBMap.E_MainIndex.SCOPE_DATA, iIndex + 1)
         Next
 
         ' Only the low byte of entry 1 is passed on.
-        iFoo = Map.getData(C_NBMap.E_MainIndex.SCOPE_DATA, 1) And &HFF
+        iIndex = Map.getData(C_NBMap.E_MainIndex.SCOPE_DATA, 1) And &HFF
 
         ' Data is not passed on while either channel list is open; this sample is dropped, and the
         ' state below is still reset.
         If (CB_Kanal1.DroppedDown = False And CB_Kanal2.DroppedDown = False) Then
-            MyScope.TransferScopeData(SCOPE_DATA, iFoo, Dic.RegisterByName(CB_Kanal1.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type, Dic.RegisterByName(CB_Kanal2.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type)
+            MyScope.TransferScopeData(SCOPE_DATA, iIndex, Dic.RegisterByName(CB_Kanal1.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type, Dic.RegisterByName(CB_Kanal2.Text, C_Dictionary.E_AccessLevel.REG_PRIVATE).Type)
         End If
 
         ' Sets the states for the next cycle whether or not the data was passed on.
         ScopeState = E_SC_STATE.REC_STOP
-        ScopeUpdate = E_SC_UPATE.PARAM_UPDATE
+        ScopeUpdate = E_SC_UPDATE.PARAM_UPDATE
         ScopeSend = E_SEND_CMD.PARAM_VAR
 
     End Sub

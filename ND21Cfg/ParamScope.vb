@@ -48,9 +48,6 @@ Partial Public Class ParamScope
     Private MyScope As WinScope
 
     Private MainTimer As System.Windows.Forms.Timer
-    ''' <summary>
-    ''' VB array bounds are inclusive, so SCOPE_DATA(64) holds 65 values, indices 0 to 64.
-    ''' </summary>
     Private SCOPE_DATA(64) As Integer
     Private m_bScHold As Boolean
 
@@ -58,7 +55,7 @@ Partial Public Class ParamScope
 
     Private ScopeState As E_SC_STATE = E_SC_STATE.REC_STOP
 
-    Private ScopeUpdate As E_SC_UPATE = E_SC_UPATE.PARAM_UPDATE
+    Private ScopeUpdate As E_SC_UPDATE = E_SC_UPDATE.PARAM_UPDATE
 
     Private ScopeSend As E_SEND_CMD = E_SEND_CMD.PARAM_VAR
 
@@ -104,10 +101,6 @@ Partial Public Class ParamScope
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
-    ''' <summary>
-    ''' MyBase.Dispose runs whether or not disposing is True; the designer components are released
-    ''' only on an explicit Dispose.
-    ''' </summary>
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
             If Not (components Is Nothing) Then
