@@ -78,7 +78,7 @@ Public Class DialogDevice
     End Function
 
     Function getAddrName() As String
-        Return CStr(N_NetAddr.Value.ToString)
+        Return N_NetAddr.Value.ToString
     End Function
 
 #End Region
@@ -147,7 +147,7 @@ Public Class DialogDevice
      Handles N_NetAddr.MouseDown
         ' Keeps the address below BusAddr, e.g. BusAddr 32 and value 40 gives 31; each change
         ' saves and reconnects through ValueChanged.
-        Dim BusAddr As Integer = map.getData(C_NBMap.E_MainIndex.GLOBAL_INFO, 1)
+        Dim BusAddr As Integer = map.getData(C_NBMap.E_MainIndex.GLOBAL_INFO, C_NBMap.E_GlobalInfo.ND_COUNT)
 
         If BusAddr > 0 Then
             If N_NetAddr.Maximum > BusAddr - 1 Then

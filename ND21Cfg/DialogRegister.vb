@@ -185,7 +185,7 @@ Public Class DialogRegister
 #Region " Event Functions"
     Private Sub SetFilter(ByVal iLevel As Integer)
         Dim sKey As Microsoft.Win32.RegistryKey
-        Dim iFilterLevelTemp As Object
+        Dim iFilterLevelTemp As Integer
         ' Keeps the previous level, so a level the user may not use can be undone.
         iFilterLevelTemp = FilterLevel
         FilterLevel = iLevel
@@ -260,8 +260,7 @@ Public Class DialogRegister
     ''' </summary>
     Private Sub DialogRegister_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
         CenterToScreen()
-        Dim sts As Boolean
-        sts = TB_Auswahl.Focus()
+        TB_Auswahl.Focus()
     End Sub
 
     Private Sub LB_Register_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LB_Register.KeyDown

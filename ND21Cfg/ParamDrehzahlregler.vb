@@ -27,20 +27,18 @@ Public Class ParamDrehzahlregler
 
     Public Overrides Function ParamUpdate() As Boolean
 
-        Dim ret As Boolean = True
-
         'Daten der Map aktualisieren
-        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) = ret Then
-            m_inFilter = CInt(Map.getData(C_NBMap.E_MainIndex.LOCAL, 1))
-            m_inKd = CInt(Map.getData(C_NBMap.E_MainIndex.LOCAL, 2))
-            m_inKp = CInt(Map.getData(C_NBMap.E_MainIndex.LOCAL, 3))
-            m_inKi = CInt(Map.getData(C_NBMap.E_MainIndex.LOCAL, 4))
+        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
+            m_inFilter = Map.getData(C_NBMap.E_MainIndex.LOCAL, 1)
+            m_inKd = Map.getData(C_NBMap.E_MainIndex.LOCAL, 2)
+            m_inKp = Map.getData(C_NBMap.E_MainIndex.LOCAL, 3)
+            m_inKi = Map.getData(C_NBMap.E_MainIndex.LOCAL, 4)
 
             'Ausgabe der Werte
             If m_inFilter <= 127 Then
                 ' The raw value is a fraction of 128, e.g. 64 shows "50.0%" and 127 shows "99.2%".
-                LB_nFilter.Text = (CInt(m_inFilter) / 128).ToString("0.0%")
-                TB_nFilter.Value = CInt(m_inFilter)
+                LB_nFilter.Text = (m_inFilter / 128).ToString("0.0%")
+                TB_nFilter.Value = m_inFilter
                 TB_nFilter.BackColor = Control.DefaultBackColor
             Else
                 ' Values above 127 exceed the slider Maximum of 127, which TrackBar.Value would
@@ -51,8 +49,8 @@ Public Class ParamDrehzahlregler
             End If
 
             If m_inKd <= 127 Then
-                LB_nKd.Text = (CInt(m_inKd) / 128).ToString("0.0%")
-                TB_nKd.Value = CInt(m_inKd)
+                LB_nKd.Text = (m_inKd / 128).ToString("0.0%")
+                TB_nKd.Value = m_inKd
                 TB_nKd.BackColor = Control.DefaultBackColor
             Else
                 LB_nKd.Text = ">100%"
@@ -61,8 +59,8 @@ Public Class ParamDrehzahlregler
             End If
 
             If m_inKp <= 127 Then
-                LB_nKp.Text = (CInt(m_inKp) / 128).ToString("0.0%")
-                TB_nKp.Value = CInt(m_inKp)
+                LB_nKp.Text = (m_inKp / 128).ToString("0.0%")
+                TB_nKp.Value = m_inKp
                 ' A KP of 0 is marked red and 1 or 2 yellow; the other gains get no low-value
                 ' marking.
                 Select Case m_inKp
@@ -80,8 +78,8 @@ Public Class ParamDrehzahlregler
             End If
 
             If m_inKi <= 127 Then
-                LB_nKi.Text = (CInt(m_inKi) / 128).ToString("0.0%")
-                TB_nKi.Value = CInt(m_inKi)
+                LB_nKi.Text = (m_inKi / 128).ToString("0.0%")
+                TB_nKi.Value = m_inKi
                 TB_nKi.BackColor = Control.DefaultBackColor
             Else
                 LB_nKi.Text = ">100%"

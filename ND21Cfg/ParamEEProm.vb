@@ -58,9 +58,7 @@ Public Class ParamEEProm
     ''' several update cycles, and nothing moves while the LOCAL map is invalid.
     ''' </summary>
     Public Overrides Function ParamUpdate() As Boolean
-        Dim bret As Boolean = True
-        ' bret is True here, so this runs only when the LOCAL map is valid.
-        If (Map.isValid(C_NBMap.E_MainIndex.LOCAL) = bret) Then
+        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
             ' Read data on map
             m_iEEPromBuffa = Map.getData(C_NBMap.E_MainIndex.LOCAL, 1)
             m_iEEPromBuffb = Map.getData(C_NBMap.E_MainIndex.LOCAL, 2)
@@ -219,15 +217,13 @@ Public Class ParamEEProm
 
     Private Function CheckTB_Data() As Integer
         Dim straux As String = TB_EEpromData.Text
-        Dim _iRegData As Integer
         Dim _iRetValue As Integer
         If (straux.Length > 2) Then
             straux = straux.Substring(0, 2)
         End If
         Try
             ' Any two-digit hex value 0 to 255 is accepted.
-            _iRegData = CInt("&h" & straux)
-            _iRetValue = _iRegData
+            _iRetValue = CInt("&h" & straux)
         Catch Ex As Exception
             _iRetValue = -1
         End Try

@@ -216,14 +216,12 @@ Partial Public Class ParamInfo
         Dim iMonat As Integer = iDate And &HF
         Dim iJahr As Integer = (iDate \ 16) + 1993
 
-        Dim obj As DateTime
         ' Day 0, month 0 or 13 to 15 and a day past the month's end are no date.
         Try
-            obj = New DateTime(iJahr, iMonat, iTag)
+            datWert = New DateTime(iJahr, iMonat, iTag)
         Catch ex As ArgumentOutOfRangeException
             Return "not valid"
         End Try
-        datWert = obj
 
         Return datWert.ToShortDateString
     End Function

@@ -23,8 +23,6 @@ Partial Public Class ParamLageregler
     End Sub
 
     Public Overrides Function ParamUpdate() As Boolean
-        Dim boSuccess As Boolean = True
-
         If Me.Map.isValid(C_NBMap.E_MainIndex.LOCAL) = True Then
 
             m_iLKp = Me.Map.getData(C_NBMap.E_MainIndex.LOCAL, 1)
@@ -71,7 +69,7 @@ Partial Public Class ParamLageregler
             LB_LKd.Text = "--"
         End If
 
-        Return boSuccess
+        Return True
     End Function
 
     Private Sub TB_LKd_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_LKd.Scroll

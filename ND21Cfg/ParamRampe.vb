@@ -39,9 +39,9 @@ Public Class ParamRampe
         ' Lokale Karte gültig?
         If (Map.isValid(C_NBMap.E_MainIndex.LOCAL) = True) Then
             ' Lokale Karte einlesen und prüfen
-            m_iSwVersion2 = CType(Map.getData(C_NBMap.E_MainIndex.LOCAL, 1), Int32)
-            m_inRampeP = CType(Map.getData(C_NBMap.E_MainIndex.LOCAL, 2), Int32)
-            m_inRampeN = CType(Map.getData(C_NBMap.E_MainIndex.LOCAL, 3), Int32)
+            m_iSwVersion2 = Map.getData(C_NBMap.E_MainIndex.LOCAL, 1)
+            m_inRampeP = Map.getData(C_NBMap.E_MainIndex.LOCAL, 2)
+            m_inRampeN = Map.getData(C_NBMap.E_MainIndex.LOCAL, 3)
             ' Both ramps at 32767 together mean the ramps are off, which is the pair
             ' CB_Active_Click writes when unchecked. A single ramp at 32767 is shown as a value,
             ' capped and yellow.

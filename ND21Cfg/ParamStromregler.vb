@@ -67,8 +67,7 @@ Public Class ParamStromregler
         MyBase.ParamDeactive()
     End Sub
     Public Overrides Function ParamUpdate() As Boolean
-        Dim bUpdate As Boolean = True
-        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) = bUpdate Then
+        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
             m_iEEPromBuf_MSB = Map.getData(C_NBMap.E_MainIndex.LOCAL, 1)
             m_iEEPromBuf_LSB = Map.getData(C_NBMap.E_MainIndex.LOCAL, 2)
             m_iEEPromCont = Map.getData(C_NBMap.E_MainIndex.LOCAL, 3)
@@ -272,7 +271,6 @@ Public Class ParamStromregler
         Else
             m_iIKi = Me.TB_iKi.Value
             Me.TB_iKi.BackColor = Me.TB_iKi.DefaultBackColor
-            m_iIKi = Me.TB_iKi.Value
             m_iMPR2 = m_iIKi And &HFF
             Map.setData(C_NBMap.E_MainIndex.LOCAL, 6, m_iMPR2)
             If m_bIsND2204 = False Then
@@ -294,7 +292,6 @@ Public Class ParamStromregler
         Else
             m_iIKp = Me.TB_iKp.Value
             Me.TB_iKp.BackColor = Me.TB_iKp.DefaultBackColor
-            m_iIKp = Me.TB_iKp.Value
             If m_bIsND2204 Then
                 ' Kp is stored divided by four, so the low two bits are lost: slider 255 writes
                 ' 63, which reads back as 252.

@@ -40,11 +40,7 @@ Public Class ParamTestDrehzahl
     'Diese Funktion wird immer wieder aufgerufen, wenn in der View alle Objekte berechnet und festgehalten werden sollen
     'Kann in abgeleiteten Klassen überschrieben werden
     Public Overrides Function ParamUpdate() As Boolean 'Anforderungen
-        Dim bTestVal As Boolean
-
-        bTestVal = True
-
-        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) = bTestVal Then
+        If Map.isValid(C_NBMap.E_MainIndex.LOCAL) Then
 
             ' The setpoint word is read as a signed 16-bit value: its sign sets the direction, its
             ' magnitude the slider position.
