@@ -81,7 +81,7 @@ Partial Public Class MainWindow
         ' Indices 1 to 10 map to consecutive word addresses: i = 0 gives 65024, i = 9 gives 65042.
         ' The tick reads index 1 as the server address limit.
         For i = 0 To 9
-            Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL_INFO, i + 1, CInt(65024 + (i * 2)), C_NBMap.E_ObjSize.ND_WORD)          '0xFE00
+            Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL_INFO, i + 1, 65024 + (i * 2), C_NBMap.E_ObjSize.ND_WORD)          '0xFE00
         Next i
 
         ' enable errorcount
@@ -96,14 +96,9 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub GenerateTreeStructure()
-        Dim i, partID As Integer
+        Dim i As Integer
         Dim Tnode As TreeNode
-        Dim sName As String
         Dim Location As New System.Drawing.Point(217, 40)
-        Dim obj As Object
-        Dim Nodes As TreeNodeCollection
-
-        obj = Location ' Box object has constant reference for the layouter
 
         ' Tree Menue erzeugen
         TC_ParamTree.BeginUpdate()
@@ -116,17 +111,14 @@ Partial Public Class MainWindow
 
             ParamPage(i).Hide()
             Me.Controls.Add(ParamPage(i))
-            ParamPage(i).Location = obj
+            ParamPage(i).Location = Location
 
             If i > 0 Then
                 ' A page is listed when its level is at or below the current user level.
                 If PageAllowedInCurrUserLevel(ParamPage(i).VisibleAbUserLevel) = True Then
-                    partID = i
-                    sName = ParamPage(i).getTitle
-
                     ' The tag is the page index. A title such as "A/B" creates a folder "A" with
                     ' Tag 0 and a leaf "B" with Tag i.
-                    AddingNodes(sName, TC_ParamTree.Nodes, partID, ParamPage(i).ImageIndex)
+                    AddingNodes(ParamPage(i).getTitle, TC_ParamTree.Nodes, i, ParamPage(i).ImageIndex)
 
                 End If
 
@@ -319,11 +311,10 @@ Partial Public Class MainWindow
 
     Private Sub MainTimer_Tick(ByVal sender As Object, ByVal e As EventArgs)
         Dim ActPos, ActSpeed, ActTorque As Integer
-        Dim SetPos, SetSpeed, SetTorque As Long
         Dim NDStatus, NDMode As Integer
         Dim ActPos10_31 As Integer
         Dim ActPosFull As Long
-        Dim Temp, UBat, Parity, In_Out, kk31 As Integer
+        Dim UBat, Parity, In_Out As Integer
         Dim iNetAddr, iError, iErrorW As Integer
         Dim StatusBits As Integer
         Dim ParamDoRet As Integer
@@ -349,9 +340,9 @@ Partial Public Class MainWindow
         '--------- Statusleiste
 
         ' get net- and addrName
-        If (Me.map.isValid(C_NBMap.E_MainIndex.GLOBAL_INFO) = True) = True Then
+        If Me.map.isValid(C_NBMap.E_MainIndex.GLOBAL_INFO) Then
             ' -1 marks missing server data. In that case the address limit below is skipped.
-            ServerValueAddr = Me.map.getData(C_NBMap.E_MainIndex.GLOBAL_INFO, 1)
+            ServerValueAddr = Me.map.getData(C_NBMap.E_MainIndex.GLOBAL_INFO, C_NBMap.E_GlobalInfo.ND_COUNT)
         Else
             ServerValueAddr = -1
         End If

@@ -5,10 +5,6 @@ Partial Public Class MainWindow
     Protected ParamPageIndex As Integer = -1
     Protected iPageAmount As Integer = 13
 
-    ''' <summary>
-    ''' Windows Forms needs a single-threaded apartment for OLE features such as the clipboard and
-    ''' drag-and-drop.
-    ''' </summary>
     <System.STAThread()> _
     Public Shared Sub Main()
         System.Windows.Forms.Application.Run(New MainWindow())

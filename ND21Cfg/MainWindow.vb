@@ -5,16 +5,8 @@ Partial Public Class MainWindow
 
 #Region " Windows Form Designer generated code "
 
-	''' <summary>
-	''' The designer rewrites this region, so hand edits here are lost when the form is regenerated.
-	''' </summary>
 	Private components As System.ComponentModel.IContainer
 
-	''' <summary>
-	''' WithEvents lets Handles clauses bind to these fields, so renaming a field breaks its
-	''' handlers, and assigning a different control to a field moves those handlers to the new
-	''' control.
-	''' </summary>
 	Friend WithEvents Label3 As System.Windows.Forms.Label
 	Friend WithEvents MenuLevel0 As System.Windows.Forms.MenuItem
 	Friend WithEvents LB_DesTorque As System.Windows.Forms.Label
@@ -77,10 +69,6 @@ Partial Public Class MainWindow
 #End Region
 
 #Region "Window Variablen"
-    ''' <summary>
-    ''' These dialog references stay Nothing until they are assigned, and using one before that
-    ''' throws NullReferenceException.
-    ''' </summary>
     Protected dia_device As DialogDevice
     Protected dia_MainTimer As DialogZykluszeit
     Protected dia_IpKonf As DialogIpKonfig
@@ -90,20 +78,10 @@ Partial Public Class MainWindow
     Protected dic As C_Dictionary
     Protected map As C_NBMap
 
-    ''' <summary>
-    ''' Starts at 0 until it is set.
-    ''' </summary>
     Protected iStatus As Integer
 
     Protected ParamScope As C_ParamPage
-    ''' <summary>
-    ''' Declared without bounds, so the array is Nothing until it is ReDim'd, and any indexing
-    ''' before that throws NullReferenceException.
-    ''' </summary>
     Protected ParamPage() As C_ParamPage
-    ''' <summary>
-    ''' Starts as False until it is set.
-    ''' </summary>
     Protected PageChange As Boolean
 #End Region
 End Class
