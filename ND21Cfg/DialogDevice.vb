@@ -7,7 +7,7 @@ Public Class DialogDevice
     ''' False until setmap finishes, so values set while loading neither reconnect nor write back to
     ''' the registry.
     ''' </summary>
-    Private state As Boolean
+    Private bLoaded As Boolean
     Private map As C_NBMap
     Private net, addr As Integer
 
@@ -63,10 +63,10 @@ Public Class DialogDevice
         End Try
 
         ' Connect once with the loaded or default values; the change handlers skipped this while
-        ' state was False.
+        ' bLoaded was False.
         SetConnection(net, addr)
         'initialisation complete (writing on change necessary)
-        state = True
+        bLoaded = True
     End Sub
 
 #End Region
@@ -89,7 +89,7 @@ Public Class DialogDevice
     Handles N_NetAddr.ValueChanged
         addr = N_NetAddr.Value
 
-        If state Then
+        If bLoaded Then
             SetConnection(net, addr)
             ' under Mono a Close of this key elsewhere invalidates the kept handle
             Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
@@ -112,7 +112,7 @@ Public Class DialogDevice
                 net = 3
         End Select
 
-        If state Then
+        If bLoaded Then
             SetConnection(net, addr)
             ' under Mono a Close of this key elsewhere invalidates the kept handle
             Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")

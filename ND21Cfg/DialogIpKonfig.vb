@@ -21,7 +21,7 @@ Partial Public Class DialogIpKonfig
 
     Private Const LocalIp As String = "127.0.0.1"
     Private IpAdrAkt As String
-    Private state As Boolean
+    Private bRegistryOpen As Boolean
     Private map As C_NBMap
     Private Key As RegistryKey
 
@@ -101,7 +101,7 @@ Partial Public Class DialogIpKonfig
         ' is accepted.
         If map.open(TextBox1.Text) = 0 Then
             IpAdrAkt = TextBox1.Text
-            If state Then
+            If bRegistryOpen Then
                 ' Only an accepted address is written to the registry.
                 ' under Mono a Close of this key elsewhere invalidates the kept handle
                 Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
@@ -129,7 +129,7 @@ Partial Public Class DialogIpKonfig
             Key = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg")
             ' Without a stored value the local address is used.
             IpAdrAkt = CStr(Key.GetValue("IpAdresse", LocalIp))
-            state = True
+            bRegistryOpen = True
         Catch ex As Exception
             map.logPrintf("DialogIpVerbindung:Cannot read Registry")
         End Try

@@ -4,7 +4,7 @@ Public Class ParamDrehzahlMax
     Private m_inMax As Integer
     Private m_iSwVersion2 As Integer
 
-    Private m_iSpeedFactor As Double = 1
+    Private m_dSpeedFactor As Double = 1
     Private m_iMaxSpeed As Integer
 
     Public Sub New(ByRef d As C_Dictionary, ByRef m As C_NBMap)
@@ -23,7 +23,6 @@ Public Class ParamDrehzahlMax
 
     Public Overrides Function ParamUpdate() As Boolean
 
-        '65384
 
 
         If Map.isValid(C_NBMap.E_MainIndex.LOCAL) = True Then
@@ -39,11 +38,11 @@ Public Class ParamDrehzahlMax
             If (m_iSwVersion2 And &H80) = 0 Then
                 'Ist ein 12.000 Drehzahler
                 i_sp = 1
-                m_iSpeedFactor = Dic.DrehzahlFaktor(1)
+                m_dSpeedFactor = Dic.DrehzahlFaktor(1)
                 m_iMaxSpeed = 12000
             Else
                 i_sp = 0
-                m_iSpeedFactor = Dic.DrehzahlFaktor(0)
+                m_dSpeedFactor = Dic.DrehzahlFaktor(0)
                 m_iMaxSpeed = 8000
 
             End If
@@ -54,15 +53,15 @@ Public Class ParamDrehzahlMax
 
 
             ' 65535 is never clamped or put on the slider.
-            If m_inMax * m_iSpeedFactor > m_iMaxSpeed And m_inMax <> 65535 Then
+            If m_inMax * m_dSpeedFactor > m_iMaxSpeed And m_inMax <> 65535 Then
                 ' Floor keeps raw times factor at or below the limit; with factor 1.5, 12000
                 ' stores 8000.
-                m_inMax = Math.Floor(m_iMaxSpeed / m_iSpeedFactor)
+                m_inMax = Math.Floor(m_iMaxSpeed / m_dSpeedFactor)
                 Map.setData(C_NBMap.E_MainIndex.LOCAL, 1, m_inMax)
             End If
 
             If m_inMax <> 65535 Then
-                TB_MaxDrehzahl.Value = m_inMax * m_iSpeedFactor
+                TB_MaxDrehzahl.Value = m_inMax * m_dSpeedFactor
             End If
 
             LB_SpeedVal.Text = Dic.SpdDisplay(m_inMax, i_sp, 0, True).ToString("0")
@@ -86,7 +85,7 @@ Public Class ParamDrehzahlMax
         If PageActiveFlag Then
             ' Writes the raw value, slider rpm divided by the factor, only while the page is
             ' active.
-            Map.setData(C_NBMap.E_MainIndex.LOCAL, 1, Math.Floor(TB_MaxDrehzahl.Value / m_iSpeedFactor))
+            Map.setData(C_NBMap.E_MainIndex.LOCAL, 1, Math.Floor(TB_MaxDrehzahl.Value / m_dSpeedFactor))
         End If
     End Sub
 End Class

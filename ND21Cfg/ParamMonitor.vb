@@ -6,7 +6,7 @@ Imports Microsoft.Win32
 ''' </summary>
 Public Class ParamMonitor
     '# object and variable Define
-    Dim LB_Name(12) As System.Windows.Forms.Button
+    Dim BN_Name(12) As System.Windows.Forms.Button
     Dim LB_Adresse(12) As System.Windows.Forms.Label
     Dim LB_Typ(12) As System.Windows.Forms.Label
     Dim TB_Value(12) As System.Windows.Forms.TextBox
@@ -35,21 +35,21 @@ Public Class ParamMonitor
         Dim RegistryKey As RegistryKey
         For i = 1 To 12
             '#
-            '# Element LB_Name() Button:
+            '# Element BN_Name() Button:
             '#
-            LB_Name(i) = New System.Windows.Forms.Button
+            BN_Name(i) = New System.Windows.Forms.Button
             ' Rows are 30 px apart below the header labels at y=34, for example row 1 at y=58 and
             ' row 12 at y=388, inside the 420 px page height.
-            LB_Name(i).Location = New System.Drawing.Point(2, 28 + i * 30)
+            BN_Name(i).Location = New System.Drawing.Point(2, 28 + i * 30)
             ' The row number is stored as the control name; every handler converts sender.Name
             ' back to the row index, so these names must stay plain numbers.
-            LB_Name(i).Name = i.ToString
-            LB_Name(i).Size = New System.Drawing.Size(110, 22)
-            LB_Name(i).TabIndex = i
-            LB_Name(i).Text = "..."
-            LB_Name(i).TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-            AddHandler LB_Name(i).Click, AddressOf Me.BN_Button_Click
-            Me.Controls.Add(LB_Name(i))
+            BN_Name(i).Name = i.ToString
+            BN_Name(i).Size = New System.Drawing.Size(110, 22)
+            BN_Name(i).TabIndex = i
+            BN_Name(i).Text = "..."
+            BN_Name(i).TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+            AddHandler BN_Name(i).Click, AddressOf Me.BN_Button_Click
+            Me.Controls.Add(BN_Name(i))
             '#
             '# Element LB_Adresse() Label
             '#
@@ -100,7 +100,7 @@ Public Class ParamMonitor
                 ' A missing value yields "...", which marks the row as empty everywhere else on
                 ' this page.
                 s = CType(RegistryKey.GetValue(i.ToString, "..."), String)
-                LB_Name(i).Text = s
+                BN_Name(i).Text = s
             Catch e As Exception
                 Call Map.logPrintf("ParamMonitor: Unable to open Registrykey! ParamMonitor" + i.ToString)
             End Try
@@ -116,9 +116,9 @@ Public Class ParamMonitor
         For ii = 1 To 12
             ' Stored names are resolved against the dictionary again on every activation, and each
             ' used row is bound to map slot ii.
-            If LB_Name(ii).Text <> "..." Then
-                Reg(ii) = Dic.RegisterByName(LB_Name(ii).Text, C_Dictionary.E_AccessLevel.REG_PRIVATE)
-                LB_Name(ii).Text = Reg(ii).Name
+            If BN_Name(ii).Text <> "..." Then
+                Reg(ii) = Dic.RegisterByName(BN_Name(ii).Text, C_Dictionary.E_AccessLevel.REG_PRIVATE)
+                BN_Name(ii).Text = Reg(ii).Name
                 LB_Adresse(ii).Text = Dic.Int2Hex(16, Reg(ii).Adress)
                 Select Case Reg(ii).Access
                     Case C_Dictionary.E_AccessType.READ_ONLY
@@ -176,7 +176,7 @@ Public Class ParamMonitor
         If Map.isValid(C_NBMap.E_MainIndex.LOCAL) = True Then
             For ii = 1 To 12
                 ' Empty rows are kept blank and disabled on every update.
-                If LB_Name(ii).Text = "..." Then
+                If BN_Name(ii).Text = "..." Then
                     TB_Value(ii).Enabled = False
                     TB_Value(ii).Text = String.Empty
                 Else
@@ -241,16 +241,16 @@ Public Class ParamMonitor
         Dim RegistryKey As RegistryKey
         Dim index As Integer = CType(sender.Name, Integer)
         ' The current name is passed in, which is "..." for an empty row.
-        DiaRes = Dic.DiaReg.ShowDialog(LB_Name(index).Text)
+        DiaRes = Dic.DiaReg.ShowDialog(BN_Name(index).Text)
         If DiaRes = DialogResult.OK Then
             Reg(index) = Dic.DiaReg.Selection
-            LB_Name(index).Text = Reg(index).Name
+            BN_Name(index).Text = Reg(index).Name
             ' Speichern im Registry
             Try
                 RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg\ParamMonitor")
                 ' This saves the choice per user. A failure is only logged, and the row is still
                 ' set up below.
-                RegistryKey.SetValue(index.ToString, LB_Name(index).Text)
+                RegistryKey.SetValue(index.ToString, BN_Name(index).Text)
             Catch e2 As Exception
                 Call Map.logPrintf("ParamMonitor: Unable to save Registrykey! ParamMonitor" + index.ToString)
             End Try

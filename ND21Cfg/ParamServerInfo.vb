@@ -90,30 +90,30 @@ Public Class ParamServerInfo
         Return True
     End Function
     Private Function ExportDataToString() As String
-        Dim CRLF As String
+        Dim LF As String
         Dim s As String = String.Empty
         Dim tab As String = ControlChars.Tab
         ' Lines end with a bare line feed, without a carriage return.
-        CRLF = ControlChars.Lf
-        s = "Evteza GmbH (c)" & CRLF
+        LF = ControlChars.Lf
+        s = "Evteza GmbH (c)" & LF
         ' Date and time follow the current culture's formats.
-        s &= "Recorded on:  " & Today.ToLongDateString & "  " & TimeString & CRLF
+        s &= "Recorded on:  " & Today.ToLongDateString & "  " & TimeString & LF
 
-        s &= "Page Name :    " & PageNameForRec & CRLF
-        s &= CRLF
-        s &= "NBServer Info :" & CRLF
+        s &= "Page Name :    " & PageNameForRec & LF
+        s &= LF
+        s &= "NBServer Info :" & LF
         ' The report reads the label texts, not the map, so it holds what the last ParamUpdate
         ' displayed.
-        s &= LB_L1.Text & tab & L_Schnittstelle.Text & CRLF
-        s &= LB_L2.Text & tab & L_NumOfClient.Text & CRLF
-        s &= LB_L3.Text & tab & L_COMState.Text & CRLF
-        s &= LB_L4.Text & tab & L_NumOfDevice.Text & CRLF
-        s &= LB_L5.Text & tab & L_COMPerf.Text & CRLF
-        s &= LB_L6.Text & tab & L_COMTransfer.Text & CRLF
-        s &= LB_L7.Text & tab & L_TCOMErr.Text & CRLF
-        s &= LB_L8.Text & tab & L_InQueue.Text & CRLF
-        s &= LB_L9.Text & tab & L_SentQueue.Text & CRLF
-        s &= LB_L10.Text & tab & L_OutQueue.Text & CRLF
+        s &= LB_L1.Text & tab & L_Schnittstelle.Text & LF
+        s &= LB_L2.Text & tab & L_NumOfClient.Text & LF
+        s &= LB_L3.Text & tab & L_COMState.Text & LF
+        s &= LB_L4.Text & tab & L_NumOfDevice.Text & LF
+        s &= LB_L5.Text & tab & L_COMPerf.Text & LF
+        s &= LB_L6.Text & tab & L_COMTransfer.Text & LF
+        s &= LB_L7.Text & tab & L_TCOMErr.Text & LF
+        s &= LB_L8.Text & tab & L_InQueue.Text & LF
+        s &= LB_L9.Text & tab & L_SentQueue.Text & LF
+        s &= LB_L10.Text & tab & L_OutQueue.Text & LF
         Return s
     End Function
 

@@ -7,7 +7,7 @@ Public Class ParamTestDrehzahl
 	Private m_iSwVersion As Integer 'Hält Zugriff auf SwVersion aufrecht
 	Private m_iSwVersion2 As Integer 'Hält Zugriff auf oberen Teil der SwVersion aufrecht
 	Private m_inSoll As Integer 'Steuerwort für Drehzahlsoll
-	Private m_iSpeedFactor As Double 'Basisfaktor zur Drehzahlbestimmung
+	Private m_dSpeedFactor As Double 'Basisfaktor zur Drehzahlbestimmung
 	Private m_iMaxSpeed As Integer 'Aktuelle Maximaldrehzahl einstellbar 0.1 U/min
 	Private m_iStatus As Integer 'Aktueller Status von STW2
 	Private m_inMax As Integer 'Aktuelle Maximaldrehzahl 0.1 U/min
@@ -62,10 +62,10 @@ Public Class ParamTestDrehzahl
             ' Phase bit clear selects phase 1 and DrehzahlFaktor(1); set selects phase 0.
             If (m_iSwVersion2 And &H80) = 0 Then
                 ndPhase = 1
-                m_iSpeedFactor = Dic.DrehzahlFaktor(1)
+                m_dSpeedFactor = Dic.DrehzahlFaktor(1)
             Else 'Phase-Bit ist gesetzt
                 ndPhase = 0
-                m_iSpeedFactor = Dic.DrehzahlFaktor(0)
+                m_dSpeedFactor = Dic.DrehzahlFaktor(0)
             End If
             m_iMaxSpeed = m_inMax
             ' Ticks every 1/30 and large steps of 1/100 of the maximum; with 3000, ticks are 100
