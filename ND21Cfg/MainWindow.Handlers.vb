@@ -61,27 +61,27 @@ Partial Public Class MainWindow
         Me.map.setMaxIndex(C_NBMap.E_MainIndex.GLOBAL, 12) ' init IDX
 
         ' Index 2 is the status byte. Start, enable and emergency stop all write to it.
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 1, 65376, C_NBMap.E_ObjSize.ND_WORD)    '0xFF60
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 2, 65280, C_NBMap.E_ObjSize.ND_BYTE)   '0xFF00
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 3, 64898, C_NBMap.E_ObjSize.ND_WORD)   '0xFD82   ; Error
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 1, &HFF60, C_NBMap.E_ObjSize.ND_WORD)
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 2, &HFF00, C_NBMap.E_ObjSize.ND_BYTE)
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 3, &HFD82, C_NBMap.E_ObjSize.ND_WORD)   ' Error
         ' Index 4 is written with 1 by the reset button.
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 4, 65535, C_NBMap.E_ObjSize.ND_RESET)    '0xFFFF
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 5, 65318, C_NBMap.E_ObjSize.ND_BYTE)    '0xFF26   ; KK31
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 6, 65319, C_NBMap.E_ObjSize.ND_BYTE)    '0xFF27   ; Typ
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 4, &HFFFF, C_NBMap.E_ObjSize.ND_RESET)
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 5, &HFF26, C_NBMap.E_ObjSize.ND_BYTE)    ' KK31
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 6, &HFF27, C_NBMap.E_ObjSize.ND_BYTE)    ' Typ
         ' Indices 7 and 8 are the high and low words of the position. The tick combines them.
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 7, 65302, C_NBMap.E_ObjSize.ND_WORD) '0xFF16   ; Pos.Hi
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 8, 65304, C_NBMap.E_ObjSize.ND_WORD)   '0xFF18   ; Pos.Lo
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 9, 65292, C_NBMap.E_ObjSize.ND_WORD) '0xFF0C   ; Speed
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 10, 65282, C_NBMap.E_ObjSize.ND_WORD)   '0xFF02   ; Torque
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 11, 65379, C_NBMap.E_ObjSize.ND_BYTE) '0xFF63   ; For Enable-Flag
-        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 12, 64906, C_NBMap.E_ObjSize.ND_BYTE)   '0xFD8A   ; USB for USB connected flag
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 7, &HFF16, C_NBMap.E_ObjSize.ND_WORD) ' Pos.Hi
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 8, &HFF18, C_NBMap.E_ObjSize.ND_WORD)   ' Pos.Lo
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 9, &HFF0C, C_NBMap.E_ObjSize.ND_WORD) ' Speed
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 10, &HFF02, C_NBMap.E_ObjSize.ND_WORD)   ' Torque
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 11, &HFF63, C_NBMap.E_ObjSize.ND_BYTE) ' For Enable-Flag
+        Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL, 12, &HFD8A, C_NBMap.E_ObjSize.ND_BYTE)   ' USB for USB connected flag
 
         Me.map.setMaxIndex(C_NBMap.E_MainIndex.GLOBAL_INFO, 10) ' init IDX
 
-        ' Indices 1 to 10 map to consecutive word addresses: i = 0 gives 65024, i = 9 gives 65042.
+        ' Indices 1 to 10 map to consecutive word addresses: i = 0 gives &HFE00, i = 9 gives &HFE12.
         ' The tick reads index 1 as the server address limit.
         For i = 0 To 9
-            Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL_INFO, i + 1, 65024 + (i * 2), C_NBMap.E_ObjSize.ND_WORD)          '0xFE00
+            Me.map.setObj(C_NBMap.E_MainIndex.GLOBAL_INFO, i + 1, &HFE00 + (i * 2), C_NBMap.E_ObjSize.ND_WORD)
         Next i
 
         ' enable errorcount

@@ -15,15 +15,13 @@ Public Class ParamDrehzahlMax
     Public Overrides Sub ParamActive()
 
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 2)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, 65384, C_NBMap.E_ObjSize.ND_WORD)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, 65379, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, &HFF68, C_NBMap.E_ObjSize.ND_WORD)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, &HFF63, C_NBMap.E_ObjSize.ND_BYTE)
 
         MyBase.ParamActive()
     End Sub
 
     Public Overrides Function ParamUpdate() As Boolean
-
-
 
         If Map.isValid(C_NBMap.E_MainIndex.LOCAL) = True Then
 

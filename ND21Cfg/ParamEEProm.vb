@@ -32,16 +32,16 @@ Public Class ParamEEProm
 #End Region
 #Region "Functions"
     ''' <summary>
-    ''' Binds LOCAL indexes 1 to 3 to byte objects 64904, 64905 and 64906. ParamUpdate relies on
+    ''' Binds LOCAL indexes 1 to 3 to byte objects &HFD88, &HFD89 and &HFD8A. ParamUpdate relies on
     ''' this order: 1 holds the address or read result, 2 the data, 3 the control byte.
     ''' </summary>
     Public Overrides Sub ParamActive()
 
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 3)
 
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, 64904, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, 64905, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 3, 64906, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, &HFD88, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, &HFD89, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 3, &HFD8A, C_NBMap.E_ObjSize.ND_BYTE)
         TB_EEpromAddr.Text = String.Empty
         TB_EEpromData.Text = String.Empty
         LB_Message.Text = String.Empty

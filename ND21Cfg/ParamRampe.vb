@@ -26,9 +26,9 @@ Public Class ParamRampe
         ' Indices 1 to 3 are the ones ParamUpdate and the handlers use. Index 1 is a byte; 2 and 3
         ' are words.
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 3)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, 65379, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, 65388, C_NBMap.E_ObjSize.ND_WORD)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 3, 65390, C_NBMap.E_ObjSize.ND_WORD)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, &HFF63, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, &HFF6C, C_NBMap.E_ObjSize.ND_WORD)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 3, &HFF6E, C_NBMap.E_ObjSize.ND_WORD)
         MyBase.ParamActive()
     End Sub
 

@@ -427,22 +427,22 @@ Partial Public Class ParamScope
         Map.setMaxIndex(C_NBMap.E_MainIndex.SCOPE, 9)
         ' Indices 1 to 9 map to device addresses, and the index numbers are the ones
         ' ParamUpdateScope and SetChannel use.
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 1, 65338, C_NBMap.E_ObjSize.ND_WORD)
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 2, 65340, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 3, 65336, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 4, 65344, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 5, 65345, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 6, 65342, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 7, 65337, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 8, 65343, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 9, 64906, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 1, &HFF3A, C_NBMap.E_ObjSize.ND_WORD)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 2, &HFF3C, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 3, &HFF38, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 4, &HFF40, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 5, &HFF41, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 6, &HFF3E, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 7, &HFF39, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 8, &HFF3F, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE, 9, &HFD8A, C_NBMap.E_ObjSize.ND_BYTE)
 
         Map.setMaxIndex(C_NBMap.E_MainIndex.SCOPE_DATA, 65)
         ' Variable #1 is written to refresh Scope data acquisition
-        Map.setObj(C_NBMap.E_MainIndex.SCOPE_DATA, 1, 65341, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.SCOPE_DATA, 1, &HFF3D, C_NBMap.E_ObjSize.ND_BYTE)
         For iCnt As Integer = 1 To 64
-            ' 64 four-byte objects from 64928 (64896 + 32) cover 256 bytes.
-            Map.setObj(C_NBMap.E_MainIndex.SCOPE_DATA, iCnt + 1, 64896 + 32 + (iCnt - 1) * 4, C_NBMap.E_ObjSize.ND_LONG)
+            ' 64 four-byte objects from &HFDA0 cover 256 bytes.
+            Map.setObj(C_NBMap.E_MainIndex.SCOPE_DATA, iCnt + 1, &HFDA0 + (iCnt - 1) * 4, C_NBMap.E_ObjSize.ND_LONG)
         Next
 
         CB_ZeitBasis.Items.Clear()

@@ -25,10 +25,10 @@ Public Class ParamStromgrenzwerte
         Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 4)
 
         'Obj 5104 - Systemparameter
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, 64904, C_NBMap.E_ObjSize.ND_BYTE)                 'subobj 15: EEPBUF
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, 64906, C_NBMap.E_ObjSize.ND_BYTE)                 'subobj 17: EECONTROL 
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 3, 65383, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 4, 65382, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, &HFD88, C_NBMap.E_ObjSize.ND_BYTE)                 'subobj 15: EEPBUF
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, &HFD8A, C_NBMap.E_ObjSize.ND_BYTE)                 'subobj 17: EECONTROL 
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 3, &HFF67, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 4, &HFF66, C_NBMap.E_ObjSize.ND_BYTE)
 
         m_EEState = E_EEState.EEState1
         MyTimer.Start()

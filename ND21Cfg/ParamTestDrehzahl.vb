@@ -27,11 +27,11 @@ Public Class ParamTestDrehzahl
 		Map.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 5)
 
         ' The slot numbers here are the indices ParamUpdate reads, so both must change together.
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, 65288, C_NBMap.E_ObjSize.ND_WORD)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, 65378, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 3, 65379, C_NBMap.E_ObjSize.ND_BYTE)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 4, 65280, C_NBMap.E_ObjSize.ND_FLAG)
-        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 5, 65384, C_NBMap.E_ObjSize.ND_WORD)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 1, &HFF08, C_NBMap.E_ObjSize.ND_WORD)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 2, &HFF62, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 3, &HFF63, C_NBMap.E_ObjSize.ND_BYTE)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 4, &HFF00, C_NBMap.E_ObjSize.ND_FLAG)
+        Map.setObj(C_NBMap.E_MainIndex.LOCAL, 5, &HFF68, C_NBMap.E_ObjSize.ND_WORD)
 
         'und jetzt die Berechnung der Parameter starten
         MyBase.ParamActive()
