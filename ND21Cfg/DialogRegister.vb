@@ -63,24 +63,24 @@ Public Class DialogRegister
 
         Select Case FilterLevel
             Case 0
-                LwAddressLimit = 65376
-                HiAddressLimit = 65407
+                LwAddressLimit = &HFF60
+                HiAddressLimit = &HFF7F
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PUBLIC
             Case 1
-                LwAddressLimit = 64896
-                HiAddressLimit = 65407
+                LwAddressLimit = &HFD80
+                HiAddressLimit = &HFF7F
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PUBLIC
             Case 2
                 LwAddressLimit = 0
-                HiAddressLimit = 65535
+                HiAddressLimit = &HFFFF
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PUBLIC
             Case 3
                 LwAddressLimit = 0
-                HiAddressLimit = 65535
+                HiAddressLimit = &HFFFF
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PROTECTED
             Case 4
                 LwAddressLimit = 0
-                HiAddressLimit = 65535
+                HiAddressLimit = &HFFFF
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PRIVATE
         End Select
     End Sub
@@ -129,7 +129,7 @@ Public Class DialogRegister
 
         ' The radio button is chosen from the limit pairs. Changing a range in the filter table
         ' means changing it here as well.
-        If (LwAddressLimit = 0) And (HiAddressLimit = 65535) Then
+        If (LwAddressLimit = 0) And (HiAddressLimit = &HFFFF) Then
             Select Case m_MyAccessLevel
                 Case C_Dictionary.E_AccessLevel.REG_PRIVATE
                     RB_Intern.Checked = True
@@ -139,9 +139,9 @@ Public Class DialogRegister
                     RB_Hardware.Checked = True
             End Select
         Else
-            If (LwAddressLimit = 64896) And (HiAddressLimit = 65407) Then
+            If (LwAddressLimit = &HFD80) And (HiAddressLimit = &HFF7F) Then
                 RB_Variable.Checked = True
-            ElseIf ((LwAddressLimit = 65376) And (HiAddressLimit = 65407)) Then
+            ElseIf ((LwAddressLimit = &HFF60) And (HiAddressLimit = &HFF7F)) Then
                 RB_Parameter.Checked = True
             End If
         End If
@@ -191,16 +191,16 @@ Public Class DialogRegister
         FilterLevel = iLevel
         Select Case FilterLevel
             Case 0
-                LwAddressLimit = 65376
-                HiAddressLimit = 65407
+                LwAddressLimit = &HFF60
+                HiAddressLimit = &HFF7F
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PUBLIC
             Case 1
-                LwAddressLimit = 64896
-                HiAddressLimit = 65407
+                LwAddressLimit = &HFD80
+                HiAddressLimit = &HFF7F
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PUBLIC
             Case 2
                 LwAddressLimit = 0
-                HiAddressLimit = 65535
+                HiAddressLimit = &HFFFF
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PUBLIC
             Case 3
                 If (Not (dictionary.GetCurrentUserLevel > 0)) Then
@@ -211,7 +211,7 @@ Public Class DialogRegister
                     Exit Sub
                 End If
                 LwAddressLimit = 0
-                HiAddressLimit = 65535
+                HiAddressLimit = &HFFFF
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PROTECTED
             Case 4
                 If (dictionary.GetCurrentUserLevel < 2) Then
@@ -220,7 +220,7 @@ Public Class DialogRegister
                     Exit Sub
                 End If
                 LwAddressLimit = 0
-                HiAddressLimit = 65535
+                HiAddressLimit = &HFFFF
                 m_MyAccessLevel = C_Dictionary.E_AccessLevel.REG_PRIVATE
         End Select
         Try

@@ -628,7 +628,7 @@ Partial Public Class MainWindow
         Me.ParamScope.ParamDo(2, 0)
 
         ' select load/save
-        Dia_FileTransfer.SelectLoadSave(True)
+        Me.dia_FileTransfer.SelectLoadSave(True)
 
         Me.dia_FileTransfer.MyShowDialog()
     End Sub
@@ -644,7 +644,7 @@ Partial Public Class MainWindow
         Me.ParamScope.ParamDo(2, 0)
 
         ' select load/save
-        Dia_FileTransfer.SelectLoadSave(False)
+        Me.dia_FileTransfer.SelectLoadSave(False)
 
         Me.dia_FileTransfer.MyShowDialog()
     End Sub

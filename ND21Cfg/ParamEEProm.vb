@@ -79,17 +79,17 @@ Public Class ParamEEProm
                             m_PageState = E_PageState.ReadEEProm
                             m_EEState = E_EEState.State2
                         Case E_EEState.State2
-                            Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, 129)
+                            Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, &H81)
                             m_PageState = E_PageState.ReadEEProm
                             m_EEState = E_EEState.State3
                             ' The wait counter is zeroed when the command is written. State3 then
                             ' allows seven polls (counter 0 to 6) and reports failure on the
-                            ' seventh if bit 32 is still clear.
+                            ' seventh if bit &H20 is still clear.
                             m_iCntWait = 0
                         Case E_EEState.State3
-                            ' Bit 32 of the control byte signals a completed read. The byte read
+                            ' Bit &H20 of the control byte signals a completed read. The byte read
                             ' back then sits in the first buffer object.
-                            If ((m_iEEPromCont And 32) <> 0) Then
+                            If ((m_iEEPromCont And &H20) <> 0) Then
                                 m_PageState = E_PageState.NormalState
                                 m_EEState = E_EEState.State1
                                 m_iEE_Data = m_iEEPromBuffa
@@ -122,13 +122,13 @@ Public Class ParamEEProm
                             m_PageState = E_PageState.WriteEEProm
                             m_EEState = E_EEState.State2
                         Case E_EEState.State2
-                            Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, 130)
+                            Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, &H82)
                             m_PageState = E_PageState.WriteEEProm
                             m_EEState = E_EEState.State3
                             m_iCntWait = 0
                         Case E_EEState.State3
-                            ' Write completion is bit 16, not the bit 32 used for reads.
-                            If ((m_iEEPromCont And 16) <> 0) Then
+                            ' Write completion is bit &H10, not the bit &H20 used for reads.
+                            If ((m_iEEPromCont And &H10) <> 0) Then
                                 m_PageState = E_PageState.NormalState
                                 m_EEState = E_EEState.State1
                                 LB_Message.ForeColor = Control.DefaultForeColor
@@ -154,7 +154,7 @@ Public Class ParamEEProm
                         Case E_EEState.State1
                             ' Copy needs no address or data, so the command goes out in State1
                             ' rather than State2.
-                            Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, 132)
+                            Map.setData(C_NBMap.E_MainIndex.LOCAL, 3, &H84)
                             m_PageState = E_PageState.CopyRamEEprom
                             m_EEState = E_EEState.State2
                         Case E_EEState.State2
@@ -164,8 +164,8 @@ Public Class ParamEEProm
                             m_EEState = E_EEState.State3
                             m_iCntWait = 0
                         Case E_EEState.State3
-                            ' Copy completion uses the same bit 16 as a write.
-                            If ((m_iEEPromCont And 16) <> 0) Then
+                            ' Copy completion uses the same bit &H10 as a write.
+                            If ((m_iEEPromCont And &H10) <> 0) Then
                                 m_PageState = E_PageState.NormalState
                                 m_EEState = E_EEState.State1
                                 LB_Message.ForeColor = Control.DefaultForeColor

@@ -365,9 +365,9 @@ Partial Public Class ParamScope
             ' default below.
             objRegistryKey = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Evteza\ND21Cfg\Scope\" + index.ToString)
 
-            Map.setData(C_NBMap.E_MainIndex.SCOPE, 4, objRegistryKey.GetValue("Channel1", 65288))
-            Map.setData(C_NBMap.E_MainIndex.SCOPE, 5, objRegistryKey.GetValue("Channel2", 65292))
-            Map.setData(C_NBMap.E_MainIndex.SCOPE, 6, objRegistryKey.GetValue("TriggerCh", 65288))
+            Map.setData(C_NBMap.E_MainIndex.SCOPE, 4, objRegistryKey.GetValue("Channel1", &HFF08))
+            Map.setData(C_NBMap.E_MainIndex.SCOPE, 5, objRegistryKey.GetValue("Channel2", &HFF0C))
+            Map.setData(C_NBMap.E_MainIndex.SCOPE, 6, objRegistryKey.GetValue("TriggerCh", &HFF08))
             CB_ZeitBasis.SelectedItem = objRegistryKey.GetValue("TimeBase", "100 ms")
 
             ' The stored level goes through the same bit-7 flip as a level typed into the text

@@ -1,4 +1,4 @@
-' C_NBMap's own jobs against the NBServer stand-in
+' C_NBMap against the NBServer stand-in
 <Collection("Bus")>
 Public Class NBMapTests
 

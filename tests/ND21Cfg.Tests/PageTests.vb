@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-' Each page's job through its own ParamActive / ParamUpdate / handlers, as MainTimer_Tick drives it
+' Each page through its own ParamActive / ParamUpdate / handlers, as MainTimer_Tick drives it
 <Collection("Bus")>
 Public Class PageTests
     Implements IDisposable
