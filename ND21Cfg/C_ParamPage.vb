@@ -93,10 +93,10 @@ Public Class C_ParamPage
 
 	Private Function ExportDataToString() As Object
 		Dim iMap As Integer, iData As Integer, sName As String
-		Dim sData As String, iUnsignedData As Integer, iSignedData As Integer
+		Dim sData As String, iSignedData As Integer
 		Dim rd As C_Dictionary.RegisterDefinition
 		Dim sResult As String = String.Empty
-		Dim sData2 As String
+		Dim sTypeText As String
 		Const sep As String = ControlChars.Tab
 		Dim CrLf As String = ControlChars.NewLine
 		' first line
@@ -121,17 +121,17 @@ Public Class C_ParamPage
 				iData = Map.getData(C_NBMap.E_MainIndex.LOCAL, iMap)
 				Select Case rd.Type
 					Case C_Dictionary.E_DataType.BIT8, C_Dictionary.E_DataType.BIT16
-						sData2 = "bin"
+						sTypeText = "bin"
 					Case C_Dictionary.E_DataType.SIGNED8, C_Dictionary.E_DataType.SIGNED16, _
 						C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
-						sData2 = "dez"
+						sTypeText = "dez"
 					Case C_Dictionary.E_DataType.HEX8, C_Dictionary.E_DataType.HEX16, _
 						C_Dictionary.E_DataType.HEX32
-						sData2 = "hex"
+						sTypeText = "hex"
 					Case C_Dictionary.E_DataType.DEGREE8, _
 						C_Dictionary.E_DataType.DEGREE12, _
 						C_Dictionary.E_DataType.DEGREE16
-						sData2 = " °"
+						sTypeText = " °"
 				End Select
 
 				Select Case rd.Type
@@ -170,14 +170,13 @@ Public Class C_ParamPage
                         sData = iSignedData.ToString
 
                     Case C_Dictionary.E_DataType.UNSIGNED8, C_Dictionary.E_DataType.UNSIGNED16
-                        iUnsignedData = iData
-						sData = iUnsignedData.ToString
+						sData = iData.ToString
 				End Select
 
 				' The hex column always shows the raw value with no padding, e.g. 10 gives "0xA".
 				' The last column is formatted by register type. The fields follow the
 				' tab-separated header, so the rows split into columns when pasted into a table.
-				sResult = sResult & iMap.ToString("0") & sep & sName & sep & "0x" & iData.ToString("X") & sep & sData2 & sep & sData & CrLf
+				sResult = sResult & iMap.ToString("0") & sep & sName & sep & "0x" & iData.ToString("X") & sep & sTypeText & sep & sData & CrLf
 
 			Next
 		Else
