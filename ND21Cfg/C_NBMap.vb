@@ -571,7 +571,7 @@ Public Class C_NBMap
 
         logPrintf("C_NBMap: Successfully connected to server!")
 
-        ClientSocket.BeginReceive(HeadInBuffer, 0, 25, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveHead), 0)
+        ClientSocket.BeginReceive(HeadInBuffer, 0, 25, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveHead), ClientSocket)
 
         open = 0
 
@@ -921,7 +921,7 @@ Public Class C_NBMap
         Try
 
 
-            iReceived = ClientSocket.EndReceive(ar)
+            iReceived = ar.AsyncState.EndReceive(ar)
 
         Catch
 
@@ -947,7 +947,7 @@ Public Class C_NBMap
 
             Try
 
-                ClientSocket.BeginReceive(HeadInBuffer, iReceivedSum, 25 - iReceivedSum, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveHead), 0)
+                ClientSocket.BeginReceive(HeadInBuffer, iReceivedSum, 25 - iReceivedSum, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveHead), ClientSocket)
 
             Catch
 
@@ -981,7 +981,7 @@ Public Class C_NBMap
 
                     Try
 
-                        ClientSocket.BeginReceive(TailData, 0, iTailSize, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveTail), 0)
+                        ClientSocket.BeginReceive(TailData, 0, iTailSize, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveTail), ClientSocket)
 
                     Catch
 
@@ -1022,7 +1022,7 @@ Public Class C_NBMap
 
         Try
 
-            iReceived = ClientSocket.EndReceive(ar)
+            iReceived = ar.AsyncState.EndReceive(ar)
 
         Catch
 
@@ -1046,7 +1046,7 @@ Public Class C_NBMap
 
             Try
 
-                ClientSocket.BeginReceive(TailData, iReceivedSum, TailData.Length - iReceivedSum, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveTail), 0)
+                ClientSocket.BeginReceive(TailData, iReceivedSum, TailData.Length - iReceivedSum, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveTail), ClientSocket)
 
             Catch
 
@@ -1281,7 +1281,7 @@ Public Class C_NBMap
 
         Try
 
-            ClientSocket.BeginReceive(HeadInBuffer, 0, 25, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveHead), 0)
+            ClientSocket.BeginReceive(HeadInBuffer, 0, 25, System.Net.Sockets.SocketFlags.None, New AsyncCallback(AddressOf OnReceiveHead), ClientSocket)
 
         Catch nExc As Exception
 

@@ -73,6 +73,24 @@ Public Class NBMapTests
     End Sub
 
     <Fact>
+    Public Sub ReopenedMap_GoesOnAfterALateReceiveOfTheClosedSocket()
+        Dim m As C_NBMap = Bus.Connect(0)
+        Bus.Peek(m, &HFF00)
+        ' the thread pool held busy, so that the closed socket's receive ends only after open, as on a loaded machine
+        Dim go As New Threading.ManualResetEvent(False)
+        For i As Integer = 1 To 64
+            Threading.ThreadPool.QueueUserWorkItem(Sub(o) go.WaitOne())
+        Next
+        Threading.Thread.Sleep(50)
+        m.close()
+        Assert.Equal(0, m.open("127.0.0.1"))
+        go.Set()
+        Threading.Thread.Sleep(200)
+        Assert.True(Bus.Exchange(m, C_NBMap.E_MainIndex.PARAMETER))
+        m.close()
+    End Sub
+
+    <Fact>
     Public Sub MissingDrive_CountsAnErrorAndStaysInvalid()
         Dim m As C_NBMap = Bus.Connect(Bus.Drives)
         m.setMaxIndex(C_NBMap.E_MainIndex.LOCAL, 1)
